@@ -1,0 +1,104 @@
+Option Strict On
+
+Imports System.Windows.Forms
+Imports System.Drawing
+
+Module MyDataGrid
+
+	Public Class a
+		Inherits System.Windows.Forms.DataGrid
+
+	    Private Const OFFSET As Integer = 5
+	    Public aBackColorMask As VScrollBar
+	    Public aBackColorMask2 As HScrollBar
+
+	    ''' <summary>
+	    ''' -1 means no row is remembered; HitTest also reports -1 for clicks outside the rows.
+	    ''' </summary>
+	    Private oldSelectedRow As Integer = -1
+
+		''' <summary>
+		''' Enter is swallowed and sent on as Alt+O to the control with that mnemonic. WParam holds
+		''' only the key code, so Ctrl+Enter or Shift+Enter match too.
+		''' </summary>
+		Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+		    If msg.WParam.ToInt32 = CType(Keys.Enter, Integer) Then
+		        SendKeys.Send("%O")
+				Return True 
+			End If
+			Return MyBase.ProcessCmdKey(msg, keyData)
+		End Function
+
+		Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
+		    MyBase.OnCurrentCellChanged(e)
+
+		    Const OFFSET As Integer = 5
+		    Dim rect1 As Rectangle = MyBase.GetCellBounds(MyBase.CurrentCell)
+		    ' A left click is synthesised near the row's left edge so keyboard navigation selects
+		    ' the whole row, as a click does.
+		    Dim args1 As MouseEventArgs = New MouseEventArgs(MouseButtons.Left, 0, OFFSET, (rect1.Y + OFFSET), 0)
+		    MyBase.OnMouseDown(args1)
+		End Sub
+
+		''' <summary>
+		''' Left-button drags never reach the base grid, so dragging cannot extend the selection.
+		''' </summary>
+		Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
+		    If (e.Button <> MouseButtons.Left) Then
+				MyBase.OnMouseMove(e)
+			End If
+		End Sub
+
+		Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+		    Dim info1 As DataGrid.HitTestInfo = MyBase.HitTest(e.X, e.Y)
+		    ' With only Shift or only Control held, the click is ignored; both together read
+		    ' "Shift, Control" and go through.
+		    If Control.ModifierKeys.ToString <> "Shift" AndAlso Control.ModifierKeys.ToString <> "Control" Then
+		        If Me.oldSelectedRow > -1 Then
+		            UnSelect(Me.oldSelectedRow)
+		        End If
+		        Me.oldSelectedRow = info1.Row
+
+		        If info1.Type = DataGrid.HitTestType.Cell Then
+		            ' Cell clicks are moved to x = OFFSET so the base grid handles them as a click
+		            ' at the row's left edge.
+		            Dim args1 As MouseEventArgs = New MouseEventArgs(e.Button, e.Clicks, OFFSET, e.Y, e.Delta)
+		            MyBase.OnMouseDown(args1)
+		        ElseIf Me.Cursor Is Cursors.Default Or Me.Cursor Is Cursors.SizeWE Then
+		            MyBase.OnMouseDown(e)
+		        End If
+		    End If
+		End Sub
+
+		Public Sub SetBarColors()
+			VertScrollBar.BackColor = Color.Red
+			VertScrollBar.ForeColor = Color.Green
+			HorizScrollBar.BackColor = Color.Red
+			HorizScrollBar.ForeColor = Color.Green
+		End Sub
+		Public Property BackColorMask() As VScrollBar
+			Get
+                Return CType(VertScrollBar, VScrollBar)
+			End Get
+			Set(ByVal Value As VScrollBar)
+				aBackColorMask = Value
+			End Set
+		End Property
+
+        Public Property BackColorMask2() As HScrollBar
+            Get
+                Return CType(HorizScrollBar, HScrollBar)
+            End Get
+            Set(ByVal Value As HScrollBar)
+                aBackColorMask2 = Value
+            End Set
+        End Property
+
+        Protected Overrides Sub OnDataSourceChanged(ByVal e As System.EventArgs)
+            ' reset variable when dataset is changed
+            Me.oldSelectedRow = -1
+
+        End Sub
+
+    End Class
+End Module

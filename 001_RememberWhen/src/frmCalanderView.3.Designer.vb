@@ -1,0 +1,62 @@
+Partial Class frmCalanderView
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label161 As MyLabel
+    Friend WithEvents Label162 As MyLabel
+    Friend WithEvents Label163 As MyLabel
+    Friend WithEvents Label164 As MyLabel
+    Friend WithEvents Label165 As MyLabel
+    Friend WithEvents Label166 As MyLabel
+    Friend WithEvents Label167 As MyLabel
+    Friend WithEvents Label168 As MyLabel
+    Friend WithEvents Label169 As MyLabel
+    Friend WithEvents Label170 As MyLabel
+    Friend WithEvents Label171 As MyLabel
+    Friend WithEvents Label172 As MyLabel
+    Friend WithEvents Label173 As MyLabel
+    Friend WithEvents Label174 As MyLabel
+    Friend WithEvents Label175 As MyLabel
+    Friend WithEvents Label176 As MyLabel
+    Friend WithEvents Label177 As MyLabel
+    Friend WithEvents Label178 As MyLabel
+    Friend WithEvents Label179 As MyLabel
+    Friend WithEvents Label180 As MyLabel
+    Friend WithEvents Label181 As MyLabel
+    Friend WithEvents Label182 As MyLabel
+    Friend WithEvents Label183 As MyLabel
+    Friend WithEvents Label184 As MyLabel
+    Friend WithEvents Label185 As MyLabel
+    Friend WithEvents Label186 As MyLabel
+    Friend WithEvents Label187 As MyLabel
+    Friend WithEvents Label188 As MyLabel
+    Friend WithEvents Label189 As MyLabel
+    Friend WithEvents Label190 As MyLabel
+    Friend WithEvents Label191 As MyLabel
+    Friend WithEvents Label192 As MyLabel
+    Friend WithEvents Label193 As MyLabel
+    Friend WithEvents Label194 As MyLabel
+    Friend WithEvents Label195 As MyLabel
+    Friend WithEvents Label196 As MyLabel
+    Friend WithEvents Label197 As MyLabel
+    Friend WithEvents Label198 As MyLabel
+    Friend WithEvents Label199 As MyLabel
+    Friend WithEvents Label200 As MyLabel
+    Friend WithEvents Label201 As MyLabel
+    Friend WithEvents Label202 As MyLabel
+    Friend WithEvents Label203 As MyLabel
+    Friend WithEvents Label204 As MyLabel
+    Friend WithEvents Label205 As MyLabel
+    Friend WithEvents Label206 As MyLabel
+    Friend WithEvents Label207 As MyLabel
+    Friend WithEvents Label208 As MyLabel
+    Friend WithEvents Label209 As MyLabel
+    Friend WithEvents Label210 As MyLabel
+    Friend WithEvents Label211 As MyLabel
+    Friend WithEvents Label212 As MyLabel
+    Friend WithEvents Label213 As MyLabel
+    Friend WithEvents Label214 As MyLabel
+    Friend WithEvents Label215 As MyLabel
+    Friend WithEvents Label216 As MyLabel
+    Friend WithEvents Label217 As MyLabel
+
+End Class

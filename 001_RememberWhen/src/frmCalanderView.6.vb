@@ -1,0 +1,4 @@
+Partial Public Class frmCalanderView
+    Inherits System.Windows.Forms.Form
+
+End Class

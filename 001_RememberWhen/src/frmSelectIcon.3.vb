@@ -1,0 +1,4 @@
+Partial Public Class frmSelectIcon
+    Inherits System.Windows.Forms.Form
+
+End Class
