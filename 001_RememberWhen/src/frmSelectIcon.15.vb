@@ -68,7 +68,7 @@ Partial Public Class frmSelectIcon
     End Sub
 
     Private Sub PictureBox230_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox230.Click
-        LastClicked = 299
+        LastClicked = 229
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
