@@ -162,6 +162,7 @@ Namespace NetSpell.SpellChecker
             '
             'lblPrompt
             '
+            Me.lblPrompt.Name = "lblPrompt"
             Me.lblPrompt.Location = New Point(8, 10)
             Me.lblPrompt.Size = New Size(130, 20)
             Me.lblPrompt.Text = "Not in dictionary:"
@@ -170,17 +171,20 @@ Namespace NetSpell.SpellChecker
             '
             Me.lblWord.Font = New Font("Verdana", 9.75!, FontStyle.Bold)
             Me.lblWord.ForeColor = Color.Firebrick
+            Me.lblWord.Name = "lblWord"
             Me.lblWord.Location = New Point(140, 10)
             Me.lblWord.Size = New Size(180, 20)
             '
             'txtReplace
             '
+            Me.txtReplace.Name = "txtReplace"
             Me.txtReplace.Location = New Point(8, 36)
             Me.txtReplace.Size = New Size(210, 20)
             Me.txtReplace.TabIndex = 0
             '
             'lstSuggestions
             '
+            Me.lstSuggestions.Name = "lstSuggestions"
             Me.lstSuggestions.Location = New Point(8, 62)
             Me.lstSuggestions.Size = New Size(210, 120)
             Me.lstSuggestions.TabIndex = 1
@@ -188,6 +192,7 @@ Namespace NetSpell.SpellChecker
             'btnReplace
             '
             Me.btnReplace.DialogResult = DialogResult.OK
+            Me.btnReplace.Name = "btnReplace"
             Me.btnReplace.Location = New Point(228, 34)
             Me.btnReplace.Size = New Size(92, 26)
             Me.btnReplace.TabIndex = 2
@@ -196,6 +201,7 @@ Namespace NetSpell.SpellChecker
             'btnIgnore
             '
             Me.btnIgnore.DialogResult = DialogResult.Ignore
+            Me.btnIgnore.Name = "btnIgnore"
             Me.btnIgnore.Location = New Point(228, 66)
             Me.btnIgnore.Size = New Size(92, 26)
             Me.btnIgnore.TabIndex = 3
@@ -204,6 +210,7 @@ Namespace NetSpell.SpellChecker
             'btnDelete
             '
             Me.btnDelete.DialogResult = DialogResult.Abort
+            Me.btnDelete.Name = "btnDelete"
             Me.btnDelete.Location = New Point(228, 98)
             Me.btnDelete.Size = New Size(92, 26)
             Me.btnDelete.TabIndex = 4
@@ -212,6 +219,7 @@ Namespace NetSpell.SpellChecker
             'btnCancel
             '
             Me.btnCancel.DialogResult = DialogResult.Cancel
+            Me.btnCancel.Name = "btnCancel"
             Me.btnCancel.Location = New Point(228, 156)
             Me.btnCancel.Size = New Size(92, 26)
             Me.btnCancel.TabIndex = 5
@@ -224,6 +232,7 @@ Namespace NetSpell.SpellChecker
             Me.ClientSize = New Size(330, 192)
             Me.Controls.AddRange(New Control() {Me.lblPrompt, Me.lblWord, Me.txtReplace, Me.lstSuggestions, Me.btnReplace, Me.btnIgnore, Me.btnDelete, Me.btnCancel})
             Me.FormBorderStyle = FormBorderStyle.FixedDialog
+            Me.Name = "SpellingForm"
             Me.MaximizeBox = False
             Me.MinimizeBox = False
             Me.ShowInTaskbar = False

@@ -126,8 +126,8 @@ Partial Public Class frmCalanderView
                     If ThisDayOfTheMonth > 0 And ThisDayOfTheMonth <= DaysInMonth Then
                         ThisLabel.Text = ThisDayOfTheMonth.ToString
                         ' The key is built as month/day/year with no leading zeros and must match
-                        ' ToShortDateString in DateCountColor exactly, or the day shows as having
-                        ' no memories.
+                        ' the text DateCountColor compares it with exactly, or the day shows as
+                        ' having no memories.
                         ThisLabel.BackColor = DateCountColor("1/" & ThisDayOfTheMonth.ToString & "/" & Me.nudYear.Value.ToString)
                     Else
                         ThisLabel.Text = ""
@@ -402,10 +402,9 @@ Partial Public Class frmCalanderView
         For Each MemoryCountRow In MemoryCountTable.Rows
             'Only want the count for the MemoryTable Where [MemoryDate]='curDate'
             Dim thisDate As DateTime = MemoryCountRow.Item("MemoryDate")
-            ' This is a plain text comparison, so it only matches when the current culture's short
-            ' date has the same month/day/year layout with no leading zeros. If several rows
-            ' match, the last one wins.
-            If curDate = thisDate.ToShortDateString Then
+            ' This is a plain text comparison against the same month/day/year layout with no
+            ' leading zeros, whatever the current culture. If several rows match, the last one wins.
+            If curDate = thisDate.ToString("M/d/yyyy", Globalization.CultureInfo.InvariantCulture) Then
                 iCount = MemoryCountRow.Item("CountOfMemory_ID")
             End If
         Next

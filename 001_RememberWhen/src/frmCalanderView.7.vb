@@ -216,7 +216,7 @@ Partial Public Class frmCalanderView
 		lblTextThree.ForeColor = System.Drawing.Color.MidnightBlue
 		lblTextThree.Location = New System.Drawing.Point(652, 28)
 		lblTextThree.Name = "lblTextThree"
-		lblTextThree.Size = New System.Drawing.Size(140, 16)
+		lblTextThree.Size = New System.Drawing.Size(140, 18)
 		lblTextThree.TabIndex = 832
 		lblTextThree.Text = "3+ Memories"
 		lblTextThree.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -225,7 +225,7 @@ Partial Public Class frmCalanderView
 		lblTextTwo.ForeColor = System.Drawing.Color.MidnightBlue
 		lblTextTwo.Location = New System.Drawing.Point(652, 8)
 		lblTextTwo.Name = "lblTextTwo"
-		lblTextTwo.Size = New System.Drawing.Size(140, 16)
+		lblTextTwo.Size = New System.Drawing.Size(140, 18)
 		lblTextTwo.TabIndex = 831
 		lblTextTwo.Text = "2 Memories"
 		lblTextTwo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -234,7 +234,7 @@ Partial Public Class frmCalanderView
 		lblTextOne.ForeColor = System.Drawing.Color.MidnightBlue
 		lblTextOne.Location = New System.Drawing.Point(480, 28)
 		lblTextOne.Name = "lblTextOne"
-		lblTextOne.Size = New System.Drawing.Size(140, 16)
+		lblTextOne.Size = New System.Drawing.Size(140, 18)
 		lblTextOne.TabIndex = 830
 		lblTextOne.Text = "1 Memory"
 		lblTextOne.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -243,7 +243,7 @@ Partial Public Class frmCalanderView
 		lblTextZero.ForeColor = System.Drawing.Color.MidnightBlue
 		lblTextZero.Location = New System.Drawing.Point(480, 8)
 		lblTextZero.Name = "lblTextZero"
-		lblTextZero.Size = New System.Drawing.Size(140, 16)
+		lblTextZero.Size = New System.Drawing.Size(140, 18)
 		lblTextZero.TabIndex = 829
 		lblTextZero.Text = "No Memories"
 		lblTextZero.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -69,7 +69,7 @@ Partial Class frmCatRename
         Me.Label2.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label2.Location = New System.Drawing.Point(8, 10)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(308, 16)
+        Me.Label2.Size = New System.Drawing.Size(308, 20)
         Me.Label2.TabIndex = 4
         Me.Label2.Text = "Current Category"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopCenter

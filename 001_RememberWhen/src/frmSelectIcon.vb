@@ -198,5 +198,13 @@ Partial Public Class frmSelectIcon
 	''' It holds Nothing until assigned and is Private, so only this class can add components to it.
 	''' </summary>
 	Private components As System.ComponentModel.IContainer
+
+	Public Sub New()
+		MyBase.New()
+
+		'This call is required by the Windows Form Designer.
+		InitializeComponent()
+
+	End Sub
 #End Region
 End Class

@@ -1,0 +1,38 @@
+''' <summary>
+''' Asks before a category is deleted. The caller puts the category's path in txtParent and, on
+''' OK, deletes it with every category below it; Cancel keeps it.
+''' </summary>
+Public Class frmCatDelete
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
+    Private Sub frmCatDelete_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PaintGradient()
+        SetLabelColors()
+    End Sub
+
+    Private Sub PaintGradient()
+        Dim bm As New Bitmap(Me.Width, Me.Height)
+        Dim g As Graphics = Graphics.FromImage(bm)
+        Dim lgbr As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, clrGadient1, clrGadient2, 1)
+        g.FillRectangle(lgbr, Me.ClientRectangle)
+        Me.BackgroundImage = bm
+    End Sub
+
+    Private Sub SetLabelColors()
+        Dim ctrl As Control
+        For Each ctrl In Panel1.Controls
+            If TypeOf ctrl Is Label Then ctrl.ForeColor = clrLabelFont
+        Next
+        For Each ctrl In Panel2.Controls
+            If TypeOf ctrl Is Button Then ctrl.ForeColor = clrLabelFont
+        Next
+    End Sub
+End Class

@@ -1,0 +1,40 @@
+''' <summary>
+''' Asks for a hyperlink. On OK the caller puts txtHyperLink's text into the memory, where the
+''' rich text box shows it as a link.
+''' </summary>
+Public Class frmInsertHyperLink
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
+    Private Sub frmInsertHyperLink_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PaintGradient()
+        SetLabelColors()
+        Me.txtHyperLink.BackColor = WorkspaceColor
+        Me.txtHyperLink.ForeColor = clrWorkSpaceFont
+    End Sub
+
+    Private Sub PaintGradient()
+        Dim bm As New Bitmap(Me.Width, Me.Height)
+        Dim g As Graphics = Graphics.FromImage(bm)
+        Dim lgbr As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, clrGadient1, clrGadient2, 1)
+        g.FillRectangle(lgbr, Me.ClientRectangle)
+        Me.BackgroundImage = bm
+    End Sub
+
+    Private Sub SetLabelColors()
+        Dim ctrl As Control
+        For Each ctrl In Panel1.Controls
+            If TypeOf ctrl Is Label Then ctrl.ForeColor = clrLabelFont
+        Next
+        For Each ctrl In Panel2.Controls
+            If TypeOf ctrl Is Button Then ctrl.ForeColor = clrLabelFont
+        Next
+    End Sub
+End Class

@@ -1,0 +1,137 @@
+Imports RememberWhen
+
+''' <summary>The program's small dialogs, each reached through frmMain's menus.</summary>
+Public Class FormsTests
+
+    ''' <summary>A main window on a fresh database, with its one-time setup done.</summary>
+    Private Function NewMain() As frmMain
+        FreshDatabase()
+        Dim main As New frmMain
+        main.Show()
+        ' Without a window manager the window is never activated, so Activated is raised here.
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {EventArgs.Empty})
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>
+    ''' Runs steps once the dialog's own message loop is running again, so a box that the steps open
+    ''' is answered by the next answer (the driver's timer does not fire while an answer runs).
+    ''' </summary>
+    Private Function Later(ByVal steps As Action(Of Form)) As Action(Of Form)
+        Return Sub(f As Form) f.BeginInvoke(Sub() steps(f))
+    End Function
+
+    Private Sub Close(ByVal main As Form)
+        WithDialogs(Sub() main.Close(), Answer(DialogResult.No))
+    End Sub
+
+    <Fact>
+    Public Sub CategoryAddRefusesABlankNameThenAddsUnderTheSelectedNodeWithTheChosenIcon()
+        Dim main = NewMain()
+        main.TreeView1.SelectedNode = main.TreeView1.Nodes(0)
+        Dim seen = WithDialogs(Sub() main.mnuCategoryAdd.PerformClick(),
+                               Later(Sub(f As Form)
+                                         Dim add = CType(f, frmCatAdd)
+                                         add.btnOK.PerformClick()
+                                         add.txtNewCategory.Text = "Holidays"
+                                         add.btnImage.PerformClick()
+                                         add.btnOK.PerformClick()
+                                     End Sub),
+                               Answer(DialogResult.OK),
+                               Sub(f As Form) GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(CType(f, frmSelectIcon).PictureBox3, {EventArgs.Empty}))
+        Assert.StartsWith("Add a category", seen(0))
+        Assert.Contains("| All |", seen(0))
+        Assert.Contains("Category name cannot be blank", seen(1))
+        Dim node = main.TreeView1.Nodes(0).Nodes(0)
+        Assert.Equal("Holidays", node.Text)
+        Assert.Equal(2, node.ImageIndex)
+        Close(main)
+    End Sub
+
+    <Fact>
+    Public Sub CategoryDeleteShowsThePathAndOnlyOkDeletes()
+        Dim main = NewMain()
+        AddCategory("Holidays", 0, 0, main.TreeView1)
+        main.TreeView1.SelectedNode = main.TreeView1.Nodes(0).Nodes(0)
+        Dim seen = WithDialogs(Sub() main.mnuCategoryDelete.PerformClick(), Answer(DialogResult.Cancel))
+        Assert.Contains("All.Holidays", seen(0))
+        Assert.Equal(1, main.TreeView1.Nodes(0).Nodes.Count)
+        WithDialogs(Sub() main.mnuCategoryDelete.PerformClick(), Sub(f As Form) CType(f, frmCatDelete).btnOK.PerformClick())
+        Assert.Equal(0, main.TreeView1.Nodes(0).Nodes.Count)
+        Close(main)
+    End Sub
+
+    <Fact>
+    Public Sub NewOpenFindAndCalendarAskAboutAnUnsavedMemoryAndCancelKeepsIt()
+        Dim main = NewMain()
+        main.txtSubject.Text = "Picnic"
+        For Each item As MenuItem In {main.mnuFileNew, main.mnuFileOpen, main.mnuFind, main.mnuCalendarView}
+            Dim seen = WithDialogs(Sub() item.PerformClick(), Answer(DialogResult.Cancel))
+            Assert.Contains("save it before going on?", seen.Single())
+            Assert.Equal("Picnic", main.txtSubject.Text)
+        Next
+        WithDialogs(Sub() main.mnuFileNew.PerformClick(), Sub(f As Form) CType(f, frmNotSavedContinue).btnNo.PerformClick())
+        Assert.Equal("", main.txtSubject.Text)
+        Close(main)
+    End Sub
+
+    <Fact>
+    Public Sub YesSavesTheMemoryBeforeANewOne()
+        Dim main = NewMain()
+        main.txtSubject.Text = "Picnic"
+        WithDialogs(Sub() main.mnuFileNew.PerformClick(), Sub(f As Form) CType(f, frmNotSavedContinue).btnYes.PerformClick())
+        Assert.Equal("", main.txtSubject.Text)
+        Assert.Equal(1, CInt(New OleDbCommand("select count(*) from Memory", cn).ExecuteScalar()))
+        Close(main)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingAsksAboutAnUnsavedMemoryAndCancelKeepsTheWindowOpen()
+        Dim main = NewMain()
+        main.txtSubject.Text = "Picnic"
+        Dim seen = WithDialogs(Sub() main.Close(), Sub(f As Form) CType(f, frmNotSaved).btnCancel.PerformClick())
+        Assert.Contains("save it before closing?", seen.Single())
+        Assert.True(main.Visible)
+        Close(main)
+        Assert.True(main.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheNameAndVersion()
+        Dim main = NewMain()
+        Dim seen = WithDialogs(Sub() main.mnuAbout.PerformClick(), Sub(f As Form) CType(f, frmAbout).btnOK.PerformClick())
+        Assert.Equal("About RememberWhen | Version " & GetType(frmMain).Assembly.GetName().Version.ToString & " | RememberWhen", seen.Single())
+        Close(main)
+    End Sub
+
+    <Fact>
+    Public Sub InsertHyperlinkPutsTheLinkIntoTheMemory()
+        Dim main = NewMain()
+        WithDialogs(Sub() main.mnuInsertHyperlink.PerformClick(),
+                    Sub(f As Form)
+                        CType(f, frmInsertHyperLink).txtHyperLink.Text = "http://example.com"
+                        CType(f, frmInsertHyperLink).btnOK.PerformClick()
+                    End Sub)
+        Assert.Contains("http://example.com", main.txtInfo.Text)
+        Assert.True(main.btnSave.Enabled)
+        Close(main)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateRefusesTheKeyAndTheDemoStays()
+        Dim main = NewMain()
+        Dim seen = WithDialogs(Sub() main.mnuUpdate.PerformClick(),
+                               Later(Sub(f As Form)
+                                         CType(f, frmUpgrade).txtCDKey.Text = "ABCD-1234-EFGH"
+                                         CType(f, frmUpgrade).btnOK.PerformClick()
+                                         CType(f, frmUpgrade).btnCancel.PerformClick()
+                                     End Sub),
+                               Answer(DialogResult.OK))
+        Assert.Contains("The CD key is not valid", seen(1))
+        Assert.True(DemoVersion)
+        Assert.EndsWith("... DEMO", main.Text)
+        Close(main)
+    End Sub
+
+End Class
