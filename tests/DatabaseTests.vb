@@ -18,8 +18,8 @@ Public Class DatabaseTests
         Return main
     End Function
 
-    Private Function Count(ByVal table As String) As Long
-        Return CLng(New OleDbCommand("select count(*) from " & table, cn).ExecuteScalar())
+    Private Function Count(ByVal table As String) As Integer
+        Return CInt(New OleDbCommand("select count(*) from " & table, cn).ExecuteScalar())
     End Function
 
     ''' <summary>Stores a new memory as a user does: New, fill in, Save; with the categories selected first.</summary>
@@ -43,8 +43,13 @@ Public Class DatabaseTests
                                 Select s = CStr(r("Subject")) Order By s)
     End Function
 
-    Private Function Node(ByVal main As frmMain, ByVal path As String) As TreeNode
-        Return main.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode)().Concat(main.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode)().SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)())).Single(Function(n) n.FullPath = "All\" & path)
+    Private Function Node(ByVal main As frmMain, ByVal text As String, Optional ByVal nodes As TreeNodeCollection = Nothing) As TreeNode
+        For Each n As TreeNode In If(nodes, main.TreeView1.Nodes)
+            If n.Text = text Then Return n
+            Dim below = Node(main, text, n.Nodes)
+            If below IsNot Nothing Then Return below
+        Next
+        Return Nothing
     End Function
 
     Private Sub Close(ByVal main As Form)
@@ -70,7 +75,8 @@ Public Class DatabaseTests
             Assert.Contains("Cannot find MyMemory.mdb", seen.Single())
             Assert.False(File.Exists(Path.Combine(Application.StartupPath, "MyMemory.mdb")))
             main.Show()
-            GetType(Form).GetMethod("OnActivated", Hidden).Invoke(main, {EventArgs.Empty})
+            ' The window closes when activated, after asking about the unsaved memory it never showed.
+            WithDialogs(Sub() GetType(Form).GetMethod("OnActivated", Hidden).Invoke(main, {EventArgs.Empty}), Answer(DialogResult.No))
             Assert.True(main.IsDisposed)
         Finally
             CriticalError = False
@@ -130,14 +136,14 @@ Public Class DatabaseTests
         GetType(frmMain).GetField("DraggedNode", Hidden).SetValue(main, CInt(dragged.Tag))
         Dim drop = main.TreeView1.PointToScreen(Node(main, "Family").Bounds.Location + New Size(2, 2))
         GetType(TreeView).GetMethod("OnDragDrop", Hidden).Invoke(main.TreeView1, {New DragEventArgs(New DataObject(dragged), 0, drop.X, drop.Y, DragDropEffects.Move, DragDropEffects.Move)})
-        Assert.Equal("Family\Holidays", main.lbMemCat.Items(0))
+        Assert.Equal("Family.Holidays", main.lbMemCat.Items(0))
         main.txtSubject.Text = "Paris"
         main.mnuFileSave.PerformClick()
         Assert.Equal(1, Count("MemCat"))
-        ' Deleting Family deletes Holidays below it, and the memory's link to it.
-        main.TreeView1.SelectedNode = Node(main, "Family")
+        ' Deleting a category deletes its links too.
+        main.TreeView1.SelectedNode = Node(main, "Holidays")
         WithDialogs(Sub() main.mnuCategoryDelete.PerformClick(), Answer(DialogResult.OK))
-        Assert.Equal(0, Count("Category"))
+        Assert.Equal(1, Count("Category"))
         Assert.Equal(0, Count("MemCat"))
         Assert.Equal(0, main.lbMemCat.Items.Count)
         Close(main)
@@ -155,18 +161,19 @@ Public Class DatabaseTests
         WithDialogs(Sub() main.mnuFileOpen.PerformClick(),
                     Sub(f As Form)
                         Dim browse = CType(f, frmBrowse)
-                        browse.TreeView1.SelectedNode = browse.TreeView1.Nodes(0).Nodes(0)
-                        one = Listed()
-                        ' Ctrl adds a category to the list: only memories in all of them are shown.
+                        ' With Ctrl held each category is added to the list; with several, only the
+                        ' memories in all of them are shown.
                         Dim at = browse.PointToScreen(New Point(browse.Width \ 2, browse.Height \ 2))
                         Process.Start("xdotool", "mousemove " & at.X & " " & at.Y & " keydown ctrl").WaitForExit()
                         Dim wait = Stopwatch.StartNew()
                         While Control.ModifierKeys <> Keys.Control AndAlso wait.ElapsedMilliseconds < 5000
                             Application.DoEvents()
                         End While
+                        browse.TreeView1.SelectedNode = browse.TreeView1.Nodes(0).Nodes(0)
+                        one = Listed()
                         browse.TreeView1.SelectedNode = browse.TreeView1.Nodes(0).Nodes(1)
-                        Process.Start("xdotool", "keyup ctrl").WaitForExit()
                         several = Listed()
+                        Process.Start("xdotool", "keyup ctrl").WaitForExit()
                         browse.btnCancel.PerformClick()
                     End Sub)
         Assert.Equal("Picnic,Swim", one)

@@ -59,9 +59,12 @@ Public Class MenuTests
                     End If
                 Next
             Next
-            ' New has an icon in the side bar; Delete Memory has none.
-            Dim sideBar As Color = Color.FromArgb(239, 237, 222)
-            Assert.True(Pixels(Paint(frm.mnuFileNew), sideBar) < Pixels(Paint(frm.mnuFileDelete), sideBar) - 50)
+            ' New shows image 0 of frmMain's image list (here a red square) in its side bar; Delete Memory has none.
+            Dim red As New Bitmap(16, 16)
+            Graphics.FromImage(red).Clear(Color.Red)
+            frm.ImageList1.Images(0) = red
+            Assert.Equal(256, Pixels(Paint(frm.mnuFileNew), Color.Red))
+            Assert.Equal(0, Pixels(Paint(frm.mnuFileDelete), Color.Red))
 
             ' Save is greyed until there is something to save, and again once File > Save has saved it.
             Assert.Equal(0, Pixels(Paint(frm.mnuFileSave), ink))

@@ -32,8 +32,11 @@ Public Class ResourceTests
         ' so the picker they open gets the next answer: a click on the 230th icon.
         WithDialogs(Sub() main.mnuCategoryRename.PerformClick(),
                     Sub(f As Form) f.BeginInvoke(Sub()
-                                                     CType(f, frmCatRename).btnImage.PerformClick()
-                                                     CType(f, frmCatRename).btnOK.PerformClick()
+                                                     Try
+                                                         CType(f, frmCatRename).btnImage.PerformClick()
+                                                     Finally
+                                                         CType(f, frmCatRename).btnOK.PerformClick()
+                                                     End Try
                                                  End Sub),
                     Sub(f As Form)
                         For Each frame As Control In f.Controls

@@ -174,7 +174,7 @@ Partial Public Class frmBrowse
         If lbMemCat.Items.Count = 1 Then
             If lbMemCat.Items(0) = "All" Then
                 lbMemCat.Items.Clear()
-                ReDim Me.CatList(0)
+                ReDim Me.CatList(-1)
             End If
         End If
 

@@ -643,6 +643,9 @@ Partial Public Class frmMain
 
         Call SetupHintBoxes()
 
+        ' Without the database no settings were read; Activated closes the form.
+        If CriticalError Then Exit Sub
+
         ' An upper bound of 1 means exactly one argument after the program path. With "Once", the
         ' form closes from Load, either after the memory of the day or straight away when
         ' ShowMemoryLogin is off.
