@@ -70,9 +70,6 @@ Namespace NetSpell.SpellChecker
         Public Event DeletedWord(ByVal sender As Object, ByVal e As SpellingEventArgs)
         Public Event ReplacedWord(ByVal sender As Object, ByVal e As ReplaceWordEventArgs)
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal container As IContainer)
             container.Add(Me)
         End Sub
@@ -268,9 +265,6 @@ Namespace NetSpell.SpellChecker.Dictionary
 
         Public Property DictionaryFolder As String = ""
         Public Property DictionaryFile As String = ""
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal container As IContainer)
             container.Add(Me)

@@ -2,7 +2,8 @@
 ' had here. These classes sit in the global namespace, so the program's lines bind to them before
 ' their Imports System.Data.OleDb, and they hand the work on to SQLite through Mono.Data.Sqlite: the
 ' file named by "Data source" is a SQLite database. They hold only what the program calls, and
-' translate the Jet dialect its SQL uses: "select top N", #m/d/yyyy# date literals, and ? parameters.
+' translate the Jet dialect its SQL uses: "select top N" and #m/d/yyyy# date literals; its ?
+' parameters are bound by place, and True/False compare with Yes/No columns kept as 1/0.
 ' Dates are kept as text "yyyy-MM-dd HH:mm:ss", the form Mono.Data.Sqlite writes a DateTime in.
 Imports System.Collections.Generic
 Imports System.Globalization
@@ -48,19 +49,13 @@ Public Class OleDbCommand
         Command = New SqliteCommand(JetToSqlite(cmdText), connection.Connection)
     End Sub
 
-    Public Property CommandType() As CommandType
-        Get
-            Return Command.CommandType
-        End Get
+    Public WriteOnly Property CommandType() As CommandType
         Set(ByVal value As CommandType)
             Command.CommandType = value
         End Set
     End Property
 
-    Public Property CommandTimeout() As Integer
-        Get
-            Return Command.CommandTimeout
-        End Get
+    Public WriteOnly Property CommandTimeout() As Integer
         Set(ByVal value As Integer)
             Command.CommandTimeout = value
         End Set
@@ -81,13 +76,14 @@ Public Class OleDbCommand
     End Function
 
     ''' <summary>
-    ''' "select top N ..." becomes "select ... limit N", and a date literal #m/d/yyyy# becomes the
-    ''' text the dates are stored as.
+    ''' "select top N ..." becomes "select ... limit N", and a date literal #m/d/yyyy# (outside a
+    ''' quoted text) becomes the text the dates are stored as.
     ''' </summary>
     Private Shared Function JetToSqlite(ByVal sql As String) As String
         Dim top As Match = Regex.Match(sql, "^\s*select\s+top\s+(\d+)\s", RegexOptions.IgnoreCase)
         If top.Success Then sql = "select " & sql.Substring(top.Length) & " limit " & top.Groups(1).Value
-        Return Regex.Replace(sql, "#([^#]*)#", Function(m As Match) "'" & Date.Parse(m.Groups(1).Value, CultureInfo.InvariantCulture).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) & "'")
+        Return Regex.Replace(sql, "'(?:[^']|'')*'|#([^#']*)#",
+                             Function(m As Match) If(m.Groups(1).Success, "'" & Date.Parse(m.Groups(1).Value, CultureInfo.InvariantCulture).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) & "'", m.Value))
     End Function
 End Class
 
@@ -120,8 +116,8 @@ Public Class OleDbDataAdapter
     End Function
 
     ''' <summary>
-    ''' Adds the key and autoincrement columns of the one table the select reads. A select over
-    ''' several tables (a join) gets none: its rows may repeat a table's key.
+    ''' Marks the key and autoincrement columns of the one table the select reads. A select over
+    ''' several tables (a join) gets no marks: its rows may repeat a table's key.
     ''' </summary>
     Public Function FillSchema(ByVal dataTable As DataTable, ByVal schemaType As SchemaType) As DataTable
         Dim tables As New List(Of String)

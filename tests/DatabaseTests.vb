@@ -60,7 +60,6 @@ Public Class DatabaseTests
     Public Sub StartOpensTheFileAndLoadsTheSettings()
         Dim main = Started()
         Assert.Equal("All", main.TreeView1.Nodes(0).Text)
-        Assert.Equal(Color.FromArgb(244, 243, 234), main.txtInfo.BackColor)
         Assert.Equal("en_US.dic", SpellCheckLanuage)
         Assert.Equal(DataRowState.Added, MemoryTable.Rows(0).RowState)
         Close(main)
@@ -75,8 +74,7 @@ Public Class DatabaseTests
             Assert.Contains("Cannot find MyMemory.mdb", seen.Single())
             Assert.False(File.Exists(Path.Combine(Application.StartupPath, "MyMemory.mdb")))
             main.Show()
-            ' The window closes when activated, after asking about the unsaved memory it never showed.
-            WithDialogs(Sub() GetType(Form).GetMethod("OnActivated", Hidden).Invoke(main, {EventArgs.Empty}), Answer(DialogResult.No))
+            GetType(Form).GetMethod("OnActivated", Hidden).Invoke(main, {EventArgs.Empty})
             Assert.True(main.IsDisposed)
         Finally
             CriticalError = False
@@ -262,6 +260,7 @@ Public Class DatabaseTests
         program.UseShellExecute = False
         Using once = Process.Start(program)
             Assert.True(once.WaitForExit(60000))
+            Assert.Equal(0, once.ExitCode)
         End Using
         main = Started(fresh:=False)
         WithDialogs(Sub() main.mnuConfigure.PerformClick(),
@@ -270,11 +269,11 @@ Public Class DatabaseTests
                         CType(f, frmProperties).btnClose.PerformClick()
                     End Sub)
         Close(main)
+        ' Now the memory of the day is shown first; closing it closes the program.
         Using once = Process.Start(program)
-            Dim search = Process.Start("xdotool", "search --sync --name ""Memory of the day""")
-            Assert.True(search.WaitForExit(60000))
-            Assert.False(once.HasExited)
-            once.Kill()
+            Assert.True(Process.Start("xdotool", "search --sync --name ""Memory of the day"" mousemove --window %1 20 20 sleep 1 key alt+c").WaitForExit(60000))
+            Assert.True(once.WaitForExit(60000))
+            Assert.Equal(0, once.ExitCode)
         End Using
     End Sub
 

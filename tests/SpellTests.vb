@@ -68,6 +68,7 @@ Public Class SpellTests
         File.WriteAllText(Path.Combine(DicFolder, "test.dic"), "3" & vbLf & "teh" & vbLf & "brwon" & vbLf & "fox" & vbLf)
         Try
             Dim main = NewMain("", "teh brwon fox")
+            Assert.NotEmpty(WithDialogs(Sub() main.mnuSpellChecker.PerformClick()))
             WithDialogs(Sub() main.mnuConfigure.PerformClick(),
                         Sub(f As Form)
                             Dim props = CType(f, RememberWhen.frmProperties)
@@ -86,6 +87,7 @@ Public Class SpellTests
     Public Sub WordAddedToThePersonalDictionaryIsNoLongerFlagged()
         Dim main = NewMain("", "brwon")
         Try
+            Assert.NotEmpty(WithDialogs(Sub() main.mnuSpellChecker.PerformClick()))
             WithDialogs(Sub() main.mnuEditPersonalDic.PerformClick(),
                         Sub(f As Form)
                             Dim dic = CType(f, RememberWhen.frmEditUserDic)

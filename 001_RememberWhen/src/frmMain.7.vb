@@ -77,7 +77,7 @@ Partial Public Class frmMain
 		Me.txtInfo.ShowSelectionMargin = True
 		Me.txtInfo.Size = New System.Drawing.Size(552, 483)
 		Me.txtInfo.TabIndex = 223
-		Me.txtInfo.Text = "RichTextBox1"
+		Me.txtInfo.Text = ""
 		Me.OpenFileDialog1.Filter = "Image Files (*.bmp,*.gif,*.jpg)|*.bmp;*.gif;*.jpg||"
 		Me.PrintDialog1.Document = Me.PrintDocument1
 		Me.PrintDocument1.DocumentName = "Remember When"

@@ -647,16 +647,16 @@ Partial Public Class frmMain
         If CriticalError Then Exit Sub
 
         ' An upper bound of 1 means exactly one argument after the program path. With "Once", the
-        ' form closes from Load, either after the memory of the day or straight away when
-        ' ShowMemoryLogin is off.
+        ' form closes just after Load (Mono fails on a form closed inside its Load), either after
+        ' the memory of the day or straight away when ShowMemoryLogin is off.
         If System.Environment.GetCommandLineArgs.GetUpperBound(0) = 1 Then
             If System.Environment.GetCommandLineArgs(1) = "Once" Then
                 If PropertiesRow("ShowMemoryLogin") Then
                     Dim MemoryLogin As New frmMemoryOfTheDay
                     MemoryLogin.ShowDialog()
-                    If System.Environment.GetCommandLineArgs(1) = "Once" Then Me.Close()
+                    If System.Environment.GetCommandLineArgs(1) = "Once" Then Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
                 Else
-                    Me.Close()
+                    Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
                 End If
             End If
         ElseIf PropertiesRow("ShowMemory") Then
