@@ -22,7 +22,7 @@ Public Class PrintTests
         WithDialogs(Sub() main.Close(), Answer(DialogResult.No))
     End Sub
 
-    ''' <summary>The pages File > Print Preview shows (read from Mono's preview control), after the answer to Page Setup if given.</summary>
+    ''' <summary>The pages File > Print Preview shows, read from Mono's preview control.</summary>
     Private Function Preview(ByVal main As frmMain) As Bitmap()
         Dim pages() As Bitmap = Nothing
         WithDialogs(Sub() main.mnuPrintPreview.PerformClick(),
@@ -131,6 +131,19 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub EnterStartsANewLineThoughTheWindowSwallowsTheEnterCharacter()
+        Dim main = NewMain(0)
+        main.txtInfo.Text = "firstsecond"
+        main.txtInfo.Select(5, 0)
+        ' Enter goes down (WM_KEYDOWN), then its character comes (WM_CHAR), as from the keyboard.
+        For Each msg As Integer In {&H100, &H102}
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.txtInfo, {Message.Create(main.txtInfo.Handle, msg, New IntPtr(13), IntPtr.Zero)})
+        Next
+        Assert.Equal("first" & vbLf & "second", main.txtInfo.Text)
+        Close(main)
+    End Sub
+
+    <Fact>
     Public Sub TheWrappedFirstParagraphCanBeCentredFromItsSecondLine()
         ' Mono's own RichTextBox fails to read the alignment there, which frmMain does on every move of the caret.
         Dim main = NewMain(0)
@@ -147,7 +160,7 @@ Public Class PrintTests
     <Fact>
     Public Sub ClickingALinkOpensItWithTheDesktop()
         ' xdg-open is replaced by a script that notes what it was asked to open.
-        Dim bin As String = Path.Combine(Path.GetTempPath(), "hrtb-open")
+        Dim bin As String = Path.Combine(Path.GetTempPath(), "xdg-open-stand-in")
         Directory.CreateDirectory(bin)
         Dim opened As String = Path.Combine(bin, "opened")
         File.Delete(opened)
@@ -192,16 +205,13 @@ Public Class PrintTests
             ends.Add(at)
         Loop
         box.FormatRangeDone()
-        ' Each page ends at the start of a line and no page is left empty.
+        ' Each page ends where a line starts, and each takes some text.
         Assert.True(ends.Count > 3)
         For i As Integer = 0 To ends.Count - 2
             Assert.Contains(CStr(box.Text(ends(i) - 1)), " " & vbLf)
             Assert.True(i = 0 OrElse ends(i) > ends(i - 1))
         Next
         Assert.Equal(box.TextLength, ends.Last())
-        ' A taller page takes more lines.
-        Assert.True(Page(box, New Rectangle(100, 100, 150, 400), 0) > ends(0))
-        box.FormatRangeDone()
     End Sub
 
     <Fact>

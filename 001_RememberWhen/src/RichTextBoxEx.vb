@@ -68,6 +68,19 @@ Public Class RichTextBoxEx
     End Sub
 
     ''' <summary>
+    ''' A Windows rich edit box starts the new line as Enter goes down, so frmMain, whose
+    ''' KeyPreview swallows the Enter character, still gets new lines. Mono's box waits for that
+    ''' character, which never comes, so the line break is put in here when the key goes down.
+    ''' </summary>
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        MyBase.OnKeyDown(e)
+        If e.KeyCode = Keys.Enter AndAlso Not e.Handled AndAlso Not Me.ReadOnly Then
+            SelectedText = vbLf
+            e.SuppressKeyPress = True
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Lays out the characters from charFrom up to charTo inside e.MarginBounds, wrapping lines at
     ''' spaces (a word wider than the margins is broken between characters), and draws them on
     ''' e.Graphics unless measureOnly. Stops before the first line that would cross the bottom
