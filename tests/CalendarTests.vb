@@ -7,16 +7,6 @@ Public Class CalendarTests
 
     Private ReadOnly Year As Integer = Now.Year
 
-    Private Function NewMain() As frmMain
-        FreshDatabase()
-        Dim main As New frmMain
-        main.Show()
-        ' Xvfb has no window manager to activate the window, so the setup it runs on Activated is raised here.
-        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, New Object() {EventArgs.Empty})
-        Application.DoEvents()
-        Return main
-    End Function
-
     Private Sub AddMemory(ByVal day As Date, ByVal subject As String)
         Dim cmd As New OleDbCommand("insert into Memory (MemoryDate, Review, DateUncertain, Subject, Info) values (?, 0, 0, '" & subject & "', '')", _Public.cn)
         cmd.Parameters.Add("@MemoryDate", OleDbType.Date).Value = day
@@ -51,7 +41,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub OpensOnThisYearWithEveryMonthLaidOutAndDaysColouredByCount()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         AddMemory(New Date(Year, 1, 5), "One")
         AddMemory(New Date(Year, 12, 24), "Two") : AddMemory(New Date(Year, 12, 24), "Two")
         For i = 1 To 3 : AddMemory(New Date(Year, 7, 4), "Three") : Next
@@ -77,7 +67,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub YearBoxRedrawsTheMonthsForThatYear()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         AddMemory(#2/29/2024#, "Leap day")
         OpenCalendar(main, Sub(f As Form)
                                Dim cal = CType(f, frmCalanderView)
@@ -92,7 +82,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub DayWithOneMemoryOpensItInTheMainWindow()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         AddMemory(New Date(Year, 1, 5), "Skating")
         OpenCalendar(main, ClickDay(1, 5))
         Assert.Equal("Skating", main.txtSubject.Text)
@@ -102,7 +92,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub DayWithSeveralMemoriesOpensTheSearchGridForThatDay()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         AddMemory(New Date(Year, 3, 6), "First") : AddMemory(New Date(Year, 3, 6), "Second")
         AddMemory(New Date(Year, 3, 7), "Other day")
         Dim rows As Integer
@@ -120,7 +110,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub DayWithNoMemoryStartsANewOne()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         Dim before = _Public.MemoryTable
         OpenCalendar(main, ClickDay(1, 7))
         Assert.NotSame(before, _Public.MemoryTable)
@@ -130,7 +120,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub DoneClosesTheCalendarAndLeavesTheMemoryAlone()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         Dim before = _Public.MemoryTable
         Dim cal As Form = Nothing
         Dim seen = OpenCalendar(main, Sub(f As Form)
@@ -145,7 +135,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub BlankCellIsIgnored()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         OpenCalendar(main, Sub(f As Form)
                                Click(Days(f, 1).First(Function(l) l.Text = ""))
                                Assert.Equal(DialogResult.None, f.DialogResult)
@@ -156,7 +146,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub BandsAndLegendFollowThePropertiesCounts()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         intPopulation1 = 2 : intPopulation2 = 4 : intPopulation3 = 6
         For i = 1 To 3 : AddMemory(New Date(Year, 1, 5), "Many") : Next
         OpenCalendar(main, Sub(f As Form)

@@ -8,16 +8,6 @@ Public Class DatabaseTests
 
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    ''' <summary>The program started on a fresh database (or on the one there), its window activated.</summary>
-    Private Function Started(Optional ByVal fresh As Boolean = True) As frmMain
-        If fresh Then FreshDatabase()
-        Dim main As New frmMain
-        main.Show()
-        ' Xvfb has no window manager to activate the window, so the setup it runs on Activated is raised here.
-        GetType(Form).GetMethod("OnActivated", Hidden).Invoke(main, {EventArgs.Empty})
-        Return main
-    End Function
-
     Private Function Count(ByVal table As String) As Integer
         Return CInt(New OleDbCommand("select count(*) from " & table, cn).ExecuteScalar())
     End Function
@@ -58,7 +48,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub StartOpensTheFileAndLoadsTheSettings()
-        Dim main = Started()
+        Dim main = StartedMain()
         Assert.Equal("All", main.TreeView1.Nodes(0).Text)
         Assert.Equal("en_US.dic", SpellCheckLanuage)
         Assert.Equal(DataRowState.Added, MemoryTable.Rows(0).RowState)
@@ -83,7 +73,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub NewSaveOpenThroughBrowseEditAndDeleteAMemory()
-        Dim main = Started()
+        Dim main = StartedMain()
         Store(main, #3/5/2024#, "Beach day", "We swam", draft:=True)
         main.mnuFileNew.PerformClick()
         Assert.Equal("", main.txtSubject.Text)
@@ -103,7 +93,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub DemoRefusesASixthMemory()
-        Dim main = Started()
+        Dim main = StartedMain()
         For i = 1 To 5
             Store(main, Now, "Memory " & i)
         Next
@@ -119,7 +109,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub CategoriesAreRenamedMovedLinkedAndDeletedWithTheirLinks()
-        Dim main = Started()
+        Dim main = StartedMain()
         AddCategory("Trips", 0, 0, main.TreeView1)
         AddCategory("Family", 0, 0, main.TreeView1)
         main.TreeView1.SelectedNode = Node(main, "Trips")
@@ -149,7 +139,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub BrowseByOneAndBySeveralCategories()
-        Dim main = Started()
+        Dim main = StartedMain()
         AddCategory("Beach", 0, 0, main.TreeView1)
         AddCategory("Family", 0, 0, main.TreeView1)
         Store(main, Now, "Swim", categories:={Node(main, "Beach")})
@@ -181,7 +171,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub SearchByDraftFlagDateRangeTitleWordsAndTextWords()
-        Dim main = Started()
+        Dim main = StartedMain()
         Store(main, #3/5/2024#, "Beach trip", "sand and sun", draft:=True)
         Store(main, #3/6/2024#, "Mountain trip", "deep snow")
         Store(main, #4/1/2024#, "Beach party", "music")
@@ -211,7 +201,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub PropertiesAreSavedAndReadBackAtTheNextStart()
-        Dim main = Started()
+        Dim main = StartedMain()
         WithDialogs(Sub() main.mnuConfigure.PerformClick(),
                     Sub(f As Form)
                         Dim props = CType(f, frmProperties)
@@ -223,7 +213,7 @@ Public Class DatabaseTests
         Close(main)
         intPopulation2 = 0
         Papercolor = Color.Empty
-        main = Started(fresh:=False)
+        main = StartedMain(fresh:=False)
         Assert.Equal(5, intPopulation2)
         Assert.Equal(9, intPopulation3)
         Assert.Equal(Color.FromArgb(10, 20, 30), main.txtInfo.BackColor)
@@ -233,7 +223,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub MemoryOfTheDayShowsARandomMemoryAndAnotherOne()
-        Dim main = Started()
+        Dim main = StartedMain()
         Store(main, #1/2/2020#, "Snow")
         Store(main, #7/8/2021#, "Sun")
         Dim shown As New List(Of String)
@@ -252,7 +242,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub OnceStartShowsTheMemoryOfTheDayOnlyIfAskedAndCloses()
-        Dim main = Started()
+        Dim main = StartedMain()
         Store(main, Now, "Snow")
         Close(main)
         Dim program As New ProcessStartInfo("mono", "RememberWhen.exe Once")
@@ -262,7 +252,7 @@ Public Class DatabaseTests
             Assert.True(once.WaitForExit(60000))
             Assert.Equal(0, once.ExitCode)
         End Using
-        main = Started(fresh:=False)
+        main = StartedMain(fresh:=False)
         WithDialogs(Sub() main.mnuConfigure.PerformClick(),
                     Sub(f As Form)
                         CType(f, frmProperties).cbShowMemoryLogin.Checked = True

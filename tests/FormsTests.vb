@@ -3,17 +3,6 @@ Imports RememberWhen
 ''' <summary>The program's small dialogs, each reached through frmMain's menus.</summary>
 Public Class FormsTests
 
-    ''' <summary>A main window on a fresh database, with its one-time setup done.</summary>
-    Private Function NewMain() As frmMain
-        FreshDatabase()
-        Dim main As New frmMain
-        main.Show()
-        ' Without a window manager the window is never activated, so Activated is raised here.
-        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {EventArgs.Empty})
-        Application.DoEvents()
-        Return main
-    End Function
-
     ''' <summary>
     ''' Runs steps once the dialog's own message loop is running again, so a box that the steps open
     ''' is answered by the next answer (the driver's timer does not fire while an answer runs).
@@ -28,7 +17,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub CategoryAddRefusesABlankNameThenAddsUnderTheSelectedNodeWithTheChosenIcon()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         main.TreeView1.SelectedNode = main.TreeView1.Nodes(0)
         Dim seen = WithDialogs(Sub() main.mnuCategoryAdd.PerformClick(),
                                Later(Sub(f As Form)
@@ -51,7 +40,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub CategoryDeleteShowsThePathAndOnlyOkDeletes()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         AddCategory("Holidays", 0, 0, main.TreeView1)
         main.TreeView1.SelectedNode = main.TreeView1.Nodes(0).Nodes(0)
         Dim seen = WithDialogs(Sub() main.mnuCategoryDelete.PerformClick(), Answer(DialogResult.Cancel))
@@ -64,7 +53,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub NewOpenFindAndCalendarAskAboutAnUnsavedMemoryAndCancelKeepsIt()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         main.txtSubject.Text = "Picnic"
         For Each item As MenuItem In {main.mnuFileNew, main.mnuFileOpen, main.mnuFind, main.mnuCalendarView}
             Dim seen = WithDialogs(Sub() item.PerformClick(), Answer(DialogResult.Cancel))
@@ -78,7 +67,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub YesSavesTheMemoryBeforeANewOne()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         main.txtSubject.Text = "Picnic"
         WithDialogs(Sub() main.mnuFileNew.PerformClick(), Sub(f As Form) CType(f, frmNotSavedContinue).btnYes.PerformClick())
         Assert.Equal("", main.txtSubject.Text)
@@ -88,7 +77,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub ClosingAsksAboutAnUnsavedMemoryAndCancelKeepsTheWindowOpen()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         main.txtSubject.Text = "Picnic"
         Dim seen = WithDialogs(Sub() main.Close(), Sub(f As Form) CType(f, frmNotSaved).btnCancel.PerformClick())
         Assert.Contains("save it before closing?", seen.Single())
@@ -99,7 +88,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub AboutShowsTheNameAndVersion()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         Dim seen = WithDialogs(Sub() main.mnuAbout.PerformClick(), Sub(f As Form) CType(f, frmAbout).btnOK.PerformClick())
         Assert.Equal("About RememberWhen | Version " & GetType(frmMain).Assembly.GetName().Version.ToString & " | RememberWhen", seen.Single())
         Close(main)
@@ -107,7 +96,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub InsertHyperlinkPutsTheLinkIntoTheMemory()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         WithDialogs(Sub() main.mnuInsertHyperlink.PerformClick(),
                     Sub(f As Form)
                         CType(f, frmInsertHyperLink).txtHyperLink.Text = "http://example.com"
@@ -120,7 +109,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub UpdateRefusesTheKeyAndTheDemoStays()
-        Dim main = NewMain()
+        Dim main = StartedMain()
         Dim seen = WithDialogs(Sub() main.mnuUpdate.PerformClick(),
                                Later(Sub(f As Form)
                                          CType(f, frmUpgrade).txtCDKey.Text = "ABCD-1234-EFGH"

@@ -34,19 +34,9 @@ Public Class MenuTests
         Next
     End Function
 
-    ''' <summary>A main window on a fresh database, holding a new memory as after the program starts.</summary>
-    Private Function NewMain() As frmMain
-        FreshDatabase()
-        Dim main As New frmMain
-        main.Show()
-        ' Xvfb has no window manager to activate the window, so the setup it runs on Activated is raised here.
-        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, New Object() {EventArgs.Empty})
-        Return main
-    End Function
-
     <Fact>
     Public Sub EveryMenuShowsItsItemsTextAndIconsAndAClickRunsTheHandler()
-        Using frm As frmMain = NewMain()
+        Using frm As frmMain = StartedMain()
             Dim ink As Color = Color.MidnightBlue
             For Each menu As MenuItem In frm.MainMenu1.MenuItems
                 Assert.True(Pixels(Paint(menu), ink) > 20, menu.Text)
@@ -77,7 +67,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub SelectedItemIsHighlightedAndSeparatorIsALine()
-        Using frm As frmMain = NewMain()
+        Using frm As frmMain = StartedMain()
             Dim highlight As Color = Color.FromArgb(189, 212, 236)
             ' The right margin, which holds no text.
             Dim plain As Bitmap = Paint(frm.mnuFileOpen)

@@ -7,12 +7,7 @@ Public Class SpellTests
 
     ''' <summary>A main window on a fresh database with a memory titled subject whose text is info.</summary>
     Private Function NewMain(ByVal subject As String, ByVal info As String) As RememberWhen.frmMain
-        FreshDatabase()
-        Dim main As New RememberWhen.frmMain
-        main.Show()
-        ' Xvfb has no window manager to activate the window, so the setup it runs on Activated is raised here.
-        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {EventArgs.Empty})
-        Application.DoEvents()
+        Dim main = StartedMain()
         main.txtSubject.Text = subject
         main.txtInfo.Text = info
         Return main

@@ -23,6 +23,19 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
+    ''' The program started on a fresh database (or on the one there), with the one-time setup that
+    ''' frmMain runs on Activated done: Xvfb has no window manager to activate the window.
+    ''' </summary>
+    Public Function StartedMain(Optional ByVal fresh As Boolean = True) As RememberWhen.frmMain
+        If fresh Then FreshDatabase()
+        Dim main As New RememberWhen.frmMain
+        main.Show()
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {EventArgs.Empty})
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>
     ''' Runs act, answering each modal form that opens meanwhile with the next of answers (in order):
     ''' each answer gets the form and closes it, e.g. by setting DialogResult or clicking a button.
     ''' Returns the forms' texts (title, then the text of their labels) in the order they opened.
