@@ -204,9 +204,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles txtInfo.LinkClicked
-        ' The link text goes to the shell, which opens it with whatever handler is registered for
-        ' it.
-        Process.Start(e.LinkText)
+        ' The link text goes to xdg-open, which opens it with whatever handler the desktop has for
+        ' it (Mono cannot hand a URL to the shell itself).
+        Process.Start("xdg-open", e.LinkText)
     End Sub
 
     Private Sub btnImgae_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImgae.Click
