@@ -1,2 +1,0 @@
-Friend Module Placeholder
-End Module
