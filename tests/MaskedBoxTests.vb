@@ -72,6 +72,13 @@ Public Class MaskedBoxTests
             Assert.Equal("1234", Clipboard.GetText())
             Assert.Equal("__-__", box.Text)
         End Using
+        ' A selection that starts on fixed characters, ") 4": only the 4 goes.
+        Using box = NewBox("(###) ###-####", "1234567890")
+            box.Select(4, 3)
+            box.Send(&H300)
+            Assert.Equal("4", Clipboard.GetText())
+            Assert.Equal("(123) 567-890_", box.Text)
+        End Using
     End Sub
 
     <Fact>

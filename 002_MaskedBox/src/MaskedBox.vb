@@ -229,6 +229,8 @@ Public Class MaskedBox
                         sPosition += 1
                 End Select
             Loop
+            'Only the slots inside the selection are removed
+            If Me.SelectionLength > 0 Then sLength = Math.Max(0, sLength - (sPosition - Me.SelectionStart))
         End If
 
         'Keep the characters before the deletion point
