@@ -123,4 +123,22 @@ Public Class FormsTests
         Close(main)
     End Sub
 
+    <Fact>
+    Public Sub HelpContentsOpensThePageInTheBrowserAndTheProgramStaysOpen()
+        ' xdg-open hands an existing page to $BROWSER, here tests/browser, which writes it to $OPENED.
+        Dim opened As String = IO.Path.Combine(Application.StartupPath, "opened")
+        IO.File.Delete(opened)
+        Environment.SetEnvironmentVariable("OPENED", opened)
+        Environment.SetEnvironmentVariable("BROWSER", IO.Path.GetFullPath(IO.Path.Combine(Application.StartupPath, "../../../browser")))
+        Dim main = StartedMain()
+        main.mnuContents.PerformClick()
+        Dim wait As Stopwatch = Stopwatch.StartNew()
+        Do Until IO.File.Exists(opened) OrElse wait.ElapsedMilliseconds > 5000
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.Equal(IO.Path.Combine(Application.StartupPath, "RememberWhen.html"), IO.File.ReadAllText(opened).Trim())
+        Assert.True(main.Visible)
+        Close(main)
+    End Sub
+
 End Class

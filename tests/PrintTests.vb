@@ -166,7 +166,8 @@ Public Class PrintTests
         File.Delete(opened)
         File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > " & opened & vbLf)
         Process.Start("chmod", "+x " & Path.Combine(bin, "xdg-open")).WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & oldPath)
         Dim main = NewMain(0)
         main.txtInfo.Text = "See http://example.com/beach today"
         main.txtInfo.Refresh()
@@ -181,6 +182,8 @@ Public Class PrintTests
         Do Until File.Exists(opened) OrElse wait.ElapsedMilliseconds > 5000
             Threading.Thread.Sleep(100)
         Loop
+        ' The stand-in is taken off PATH again, so the real xdg-open serves the other tests.
+        Environment.SetEnvironmentVariable("PATH", oldPath)
         Assert.Equal("http://example.com/beach", File.ReadAllText(opened).Trim())
         Close(main)
     End Sub

@@ -203,8 +203,7 @@ Partial Public Class frmBrowse
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         Dim iReturn As Integer 'Define iReturn as an integer
-        Const IE_PATH As String = "C:\Program Files\Internet Explorer\IEXPLORE.EXE " 'Define Internet Explorer path
-        iReturn = Shell(IE_PATH & System.Windows.Forms.Application.StartupPath & "\Browse.html", AppWinStyle.NormalFocus) 'Open the html file
+        iReturn = Process.Start("xdg-open", System.Windows.Forms.Application.StartupPath & "/Browse.html").Id 'Open the html file in the desktop's browser (as frmMain's links)
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click

@@ -83,11 +83,11 @@ Partial Public Class frmCalanderView
         Dim iReturnID As Int32
 
         ' The help page is expected in the application's startup folder, next to the executable.
-        ' The browser is started from a fixed install path.
-        sString = "C:\Program Files\Internet Explorer\IEXPLORE.EXE " + Application.StartupPath + "\CalendarView.html"
-        ' Shell starts the browser and returns at once without waiting, so the dialog stays usable
+        ' xdg-open shows it in the desktop's browser, as links in a memory open.
+        sString = Application.StartupPath + "/CalendarView.html"
+        ' Process.Start returns at once without waiting, so the dialog stays usable
         ' while the page is open.
-        iReturnID = Shell(sString, AppWinStyle.NormalFocus)
+        iReturnID = Process.Start("xdg-open", sString).Id
 
 
     End Sub

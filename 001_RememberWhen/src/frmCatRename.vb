@@ -65,7 +65,7 @@ Public Class frmCatRename
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         Dim rc As Integer
-        rc = Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " & Application.StartupPath & "\RememberWhen.html", vbNormalFocus)
+        rc = Process.Start("xdg-open", Application.StartupPath & "/RememberWhen.html").Id ' the desktop's browser, as frmMain's links
     End Sub
     ''' <summary>
     ''' Labels and buttons take the theme font colour; the text box is set separately in Load.

@@ -309,13 +309,14 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Opens the help page in a separate browser process. Wait is False, so the call returns at
-    ''' once, and the returned process ID is not used.
+    ''' Opens the help page in the desktop's browser through xdg-open, as links in a memory open
+    ''' (Mono cannot hand a file to the shell itself). The call returns at once, and the returned
+    ''' process ID is not used.
     ''' </summary>
     Private Sub mnuContents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuContents.Click
         Dim x As Integer
 
-        x = Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE " & Application.StartupPath & "\RememberWhen.html", AppWinStyle.NormalFocus, False, -1)
+        x = Process.Start("xdg-open", Application.StartupPath & "/RememberWhen.html").Id
     End Sub
 
     Private Sub mnuRandomMemory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRandomMemory.Click

@@ -298,8 +298,8 @@ Public Class frmSearch
 
    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
       Dim rc As Integer
-      rc = Shell("C:\Program Files\Internet Explorer\IEXPLORE.EXE """ & _
-           Application.StartupPath & "\" & "Search.html""", AppWinStyle.NormalFocus)
+      rc = Process.Start("xdg-open", """" & _
+           Application.StartupPath & "/" & "Search.html""").Id ' the desktop's browser, as frmMain's links
    End Sub
 
     Private Sub SetLabelColors()
