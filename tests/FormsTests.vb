@@ -125,10 +125,12 @@ Public Class FormsTests
 
     <Fact>
     Public Sub HelpContentsOpensThePageInTheBrowserAndTheProgramStaysOpen()
-        ' xdg-open hands an existing page to $BROWSER, here tests/browser, which writes it to $OPENED.
+        ' xdg-open hands an existing page to $BROWSER, here tests/browser, which writes it to $OPENED;
+        ' XDG_DATA_DIRS hides the installed browsers' desktop files, which xdg-open would take first.
         Dim opened As String = IO.Path.Combine(Application.StartupPath, "opened")
         IO.File.Delete(opened)
         Environment.SetEnvironmentVariable("OPENED", opened)
+        Environment.SetEnvironmentVariable("XDG_DATA_DIRS", Application.StartupPath)
         Environment.SetEnvironmentVariable("BROWSER", IO.Path.GetFullPath(IO.Path.Combine(Application.StartupPath, "../../../browser")))
         Dim main = StartedMain()
         main.mnuContents.PerformClick()
