@@ -131,6 +131,38 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub AWordSelectedWithTheKeyboardTakesBoldAndItalicTogetherAndBoldComesOffAgain()
+        ' Mono's own RichTextBox reports the font before a selection made with the keyboard.
+        Dim main = NewMain(0)
+        main.txtInfo.Text = "one two three"
+        Dim selectTwo = Sub()
+                            main.txtInfo.Focus()
+                            main.txtInfo.Select(4, 0)
+                            Dim at As Point = main.txtInfo.PointToScreen(main.txtInfo.GetPositionFromCharIndex(1))
+                            Process.Start("xdotool", "mousemove " & at.X & " " & at.Y + 5 & " key shift+Right shift+Right shift+Right").WaitForExit()
+                            Dim wait As Stopwatch = Stopwatch.StartNew()
+                            Do While main.txtInfo.SelectionLength < 3 AndAlso wait.ElapsedMilliseconds < 5000
+                                Application.DoEvents()
+                            Loop
+                        End Sub
+        selectTwo()
+        main.mnuFormatBold.PerformClick()
+        main.mnuFormatItalic.PerformClick()
+        main.mnuFileSave.PerformClick()
+        Assert.Contains("\i two\b0\i0", CStr(New OleDbCommand("select Info from Memory", _Public.cn).ExecuteScalar()))
+        ' Opened again, the word shows as bold and italic, and Bold takes the bold off.
+        main.mnuFileNew.PerformClick()
+        WithDialogs(Sub() main.mnuFileOpen.PerformClick(), Sub(f As Form) CType(f, frmBrowse).btnOK.PerformClick())
+        selectTwo()
+        Assert.Equal(FlatStyle.Flat, main.btnFontBold.FlatStyle)
+        Assert.Equal(FlatStyle.Flat, main.btnFontItalic.FlatStyle)
+        main.mnuFormatBold.PerformClick()
+        main.txtInfo.Select(5, 1)
+        Assert.Equal(FontStyle.Italic, main.txtInfo.SelectionFont.Style)
+        Close(main)
+    End Sub
+
+    <Fact>
     Public Sub EnterStartsANewLineThoughTheWindowSwallowsTheEnterCharacter()
         Dim main = NewMain(0)
         main.txtInfo.Text = "firstsecond"

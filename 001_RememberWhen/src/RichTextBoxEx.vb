@@ -68,6 +68,29 @@ Public Class RichTextBoxEx
     End Sub
 
     ''' <summary>
+    ''' The font of the selected text (Nothing when it mixes fonts). Mono's RichTextBox reads it
+    ''' with a selection length that it notes only when the selection is set from code (Select,
+    ''' SelectionLength, SelectAll): for a selection made with the keyboard or the mouse it gives
+    ''' the font of the character before the selection. The real length is noted for the read and
+    ''' the old one put back, so that the selection, and the end it grows from, are left alone.
+    ''' </summary>
+    Public Shadows Property SelectionFont() As Font
+        Get
+            Dim Noted As Reflection.FieldInfo = GetType(TextBoxBase).GetField("selection_length", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim OldLength As Object = Noted.GetValue(Me)
+            Noted.SetValue(Me, SelectionLength)
+            Try
+                Return MyBase.SelectionFont
+            Finally
+                Noted.SetValue(Me, OldLength)
+            End Try
+        End Get
+        Set(ByVal value As Font)
+            MyBase.SelectionFont = value
+        End Set
+    End Property
+
+    ''' <summary>
     ''' A Windows rich edit box starts the new line as Enter goes down, so frmMain, whose
     ''' KeyPreview swallows the Enter character, still gets new lines. Mono's box waits for that
     ''' character, which never comes, so the line break is put in here when the key goes down.
