@@ -13,6 +13,7 @@ Imports Mono.Data.Sqlite
 ''' <summary>Stand-in for System.Data.OleDb.OleDbType: the type of a parameter.</summary>
 Public Enum OleDbType
     [Date] = DbType.DateTime
+    VarChar = DbType.AnsiString
 End Enum
 
 ''' <summary>Stand-in for System.Data.OleDb.OleDbConnection.</summary>

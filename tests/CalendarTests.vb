@@ -8,8 +8,9 @@ Public Class CalendarTests
     Private ReadOnly Year As Integer = Now.Year
 
     Private Sub AddMemory(ByVal day As Date, ByVal subject As String)
-        Dim cmd As New OleDbCommand("insert into Memory (MemoryDate, Review, DateUncertain, Subject, Info) values (?, 0, 0, '" & subject & "', '')", _Public.cn)
+        Dim cmd As New OleDbCommand("insert into Memory (MemoryDate, Review, DateUncertain, Subject, Info) values (?, 0, 0, ?, '')", _Public.cn)
         cmd.Parameters.Add("@MemoryDate", OleDbType.Date).Value = day
+        cmd.Parameters.Add("@Subject", OleDbType.VarChar).Value = subject
         cmd.ExecuteNonQuery()
     End Sub
 

@@ -74,7 +74,10 @@ Public Class DatabaseTests
     <Fact>
     Public Sub NewSaveOpenThroughBrowseEditAndDeleteAMemory()
         Dim main = StartedMain()
+        ' Save is greyed until there is something to save, and again once File > Save has saved it.
+        Assert.False(main.mnuFileSave.Enabled)
         Store(main, #3/5/2024#, "Beach day", "We swam", draft:=True)
+        Assert.False(main.mnuFileSave.Enabled)
         main.mnuFileNew.PerformClick()
         Assert.Equal("", main.txtSubject.Text)
         WithDialogs(Sub() main.mnuFileOpen.PerformClick(), Sub(f As Form) CType(f, frmBrowse).btnOK.PerformClick())
@@ -84,6 +87,7 @@ Public Class DatabaseTests
         Assert.True(main.cbReview.Checked)
         ' A stored memory is updated in place.
         main.txtSubject.Text = "Beach"
+        Assert.True(main.mnuFileSave.Enabled)
         main.mnuFileSave.PerformClick()
         Assert.Equal("Beach", New OleDbCommand("select Subject from Memory", cn).ExecuteScalar())
         WithDialogs(Sub() main.mnuFileDelete.PerformClick(), Answer(DialogResult.Yes))
@@ -226,6 +230,8 @@ Public Class DatabaseTests
         Dim main = StartedMain()
         Store(main, #1/2/2020#, "Snow")
         Store(main, #7/8/2021#, "Sun")
+        main.mnuFileNew.PerformClick()
+        main.txtSubject.Text = "Picnic"
         Dim shown As New List(Of String)
         WithDialogs(Sub() main.mnuRandomMemory.PerformClick(),
                     Sub(f As Form)
@@ -237,6 +243,11 @@ Public Class DatabaseTests
                     End Sub)
         ' The first pick is never the first row, and another pick never repeats the last.
         Assert.Equal({"Sun " & #7/8/2021#.ToShortDateString(), "Snow " & #1/2/2020#.ToShortDateString()}, shown)
+        ' The new memory on screen is then saved as a row of its own.
+        main.mnuFileSave.PerformClick()
+        Dim rows As New DataTable
+        Call New OleDbDataAdapter(New OleDbCommand("select Subject from Memory order by Subject", cn)).Fill(rows)
+        Assert.Equal("Picnic,Snow,Sun", String.Join(",", From r In rows.Rows.Cast(Of DataRow)() Select r(0)))
         Close(main)
     End Sub
 

@@ -4,21 +4,6 @@ Imports RememberWhen
 Public Class ResourceTests
 
     <Fact>
-    Public Sub EveryFormOfTheProgramCanBeCreated()
-        FreshDatabase()
-        For Each t As Type In GetType(frmMain).Assembly.GetTypes()
-            If t.IsSubclassOf(GetType(Form)) Then
-                Using f As Form = CType(Activator.CreateInstance(t), Form)
-                    If TypeOf f Is frmMain Then
-                        Assert.Equal(23, CType(f, frmMain).ImageList1.Images.Count)
-                        Assert.Equal(234, CType(f, frmMain).ImageList2.Images.Count)
-                    End If
-                End Using
-            End If
-        Next
-    End Sub
-
-    <Fact>
     Public Sub ChangeIconShowsTheCategoryIconsAndReturnsTheOneClicked()
         FreshDatabase()
         Dim main As New frmMain

@@ -322,7 +322,10 @@ Partial Public Class frmMain
     Private Sub mnuRandomMemory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRandomMemory.Click
         ' A new form is created for each request, unlike the About, Properties and Upgrade forms.
         Dim formMemoryOfTheDay As New frmMemoryOfTheDay
+        ' The window reloads MemoryTable and MemoryRow; the memory on screen gets its own back.
+        Dim OnScreenTable As DataTable = MemoryTable, OnScreenRow As DataRow = MemoryRow
         formMemoryOfTheDay.ShowDialog()
+        MemoryTable = OnScreenTable : MemoryRow = OnScreenRow
     End Sub
 
     Private Sub mnuBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBrowse.Click
