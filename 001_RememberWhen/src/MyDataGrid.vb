@@ -100,5 +100,37 @@ Module MyDataGrid
 
         End Sub
 
+        ''' <summary>
+        ''' Mono's DataGrid keeps the selected rows when the list is replaced, so the old row stayed
+        ''' highlighted while OK opened row 0 (or, past the end of a shorter list, the next click
+        ''' threw). The selection is cleared here, while the old rows still exist, as by then
+        ''' OnDataSourceChanged runs the new rows are in place.
+        ''' </summary>
+        Public Shadows Sub SetDataBinding(ByVal dataSource As Object, ByVal dataMember As String)
+            MyBase.ResetSelection()
+            MyBase.SetDataBinding(dataSource, dataMember)
+        End Sub
+
+        ''' <summary>
+        ''' Mono's DataGrid gives row 0, not -1, when the list is empty, so the forms' "> -1" test
+        ''' let OK and a double click read a row that is not there.
+        ''' </summary>
+        Public Shadows ReadOnly Property CurrentRowIndex() As Integer
+            Get
+                If MyBase.ListManager Is Nothing OrElse MyBase.ListManager.Count = 0 Then Return -1
+                Return MyBase.CurrentRowIndex
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Mono's DataGrid starts editing row 0 when it gets the focus and throws when a read-only
+        ''' grid's list is empty, so a click or double click on an empty list closed every window.
+        ''' </summary>
+        Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+            If Me.CurrentRowIndex > -1 Then
+                MyBase.OnEnter(e)
+            End If
+        End Sub
+
     End Class
 End Module
