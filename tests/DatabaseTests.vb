@@ -170,6 +170,61 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub OkAndDoubleClickOnAnEmptyListOfBrowseOrFindOpenNothing()
+        Dim main = StartedMain()
+        AddCategory("Trips", 0, 0, main.TreeView1)
+        Store(main, #3/5/2024#, "Beach day")
+        Dim stayed As New List(Of Boolean)
+        Dim tryOpen = Sub(f As Form, grid As Control, ok As Button)
+                          ok.PerformClick()
+                          grid.Select()
+                          GetType(Control).GetMethod("OnDoubleClick", Hidden).Invoke(grid, {EventArgs.Empty})
+                          stayed.Add(f.Visible AndAlso f.DialogResult = DialogResult.None)
+                      End Sub
+        WithDialogs(Sub() main.mnuFileOpen.PerformClick(),
+                    Sub(f As Form)
+                        Dim browse = CType(f, frmBrowse)
+                        browse.TreeView1.SelectedNode = Node(main, "Trips") ' no memories
+                        tryOpen(browse, browse.dgMemory, browse.btnOK)
+                        browse.btnCancel.PerformClick()
+                    End Sub)
+        WithDialogs(Sub() main.mnuFind.PerformClick(),
+                    Sub(f As Form)
+                        Dim search = CType(f, frmSearch)
+                        search.txtSubject.Text = "zzz"
+                        search.btnFind.PerformClick()
+                        tryOpen(search, search.dgMemory, search.btnOK)
+                        search.btnCancel.PerformClick()
+                    End Sub)
+        Assert.Equal({True, True}, stayed)
+        Close(main)
+    End Sub
+
+    <Fact>
+    Public Sub ReopenedBrowseHighlightsOnlyTheRowOkOpens()
+        Dim main = StartedMain()
+        Store(main, #3/5/2024#, "Beach day")
+        Store(main, #3/6/2024#, "Mountain hike")
+        Dim highlighted As Boolean
+        WithDialogs(Sub() main.mnuFileOpen.PerformClick(),
+                    Sub(f As Form)
+                        Dim grid = CType(f, frmBrowse).dgMemory
+                        Dim cell = grid.GetCellBounds(1, 2)
+                        GetType(MyDataGrid.a).GetMethod("OnMouseDown", Hidden).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)})
+                        CType(f, frmBrowse).btnOK.PerformClick()
+                    End Sub)
+        Assert.Equal("Mountain hike", main.txtSubject.Text)
+        WithDialogs(Sub() main.mnuFileOpen.PerformClick(),
+                    Sub(f As Form)
+                        highlighted = CType(f, frmBrowse).dgMemory.IsSelected(1)
+                        CType(f, frmBrowse).btnOK.PerformClick()
+                    End Sub)
+        Assert.False(highlighted)
+        Assert.Equal("Beach day", main.txtSubject.Text)
+        Close(main)
+    End Sub
+
+    <Fact>
     Public Sub SearchByDraftFlagDateRangeTitleWordsAndTextWords()
         Dim main = StartedMain()
         Store(main, #3/5/2024#, "Beach trip", "sand and sun", draft:=True)
