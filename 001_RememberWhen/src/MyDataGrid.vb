@@ -103,8 +103,8 @@ Module MyDataGrid
         ''' <summary>
         ''' Mono's DataGrid keeps the selected rows when the list is replaced, so the old row stayed
         ''' highlighted while OK opened row 0 (or, past the end of a shorter list, the next click
-        ''' threw). The selection is cleared here, while the old rows still exist, as by then
-        ''' OnDataSourceChanged runs the new rows are in place.
+        ''' threw). The selection is cleared here, while the old rows still exist; by the time
+        ''' OnDataSourceChanged runs, the new rows have replaced them.
         ''' </summary>
         Public Shadows Sub SetDataBinding(ByVal dataSource As Object, ByVal dataMember As String)
             MyBase.ResetSelection()
