@@ -122,7 +122,8 @@ Partial Class frmMemoryOfTheDay
         Me.Label1.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label1.Location = New System.Drawing.Point(412, 12)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(52, 16)
+        ' This label is 18 high, not 16: Mono's Label draws nothing when its line is taller than the label.
+        Me.Label1.Size = New System.Drawing.Size(52, 18)
         Me.Label1.TabIndex = 179
         Me.Label1.Text = "Date"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -230,7 +230,8 @@
         Me.Label8.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label8.Location = New System.Drawing.Point(192, 216)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(148, 16)
+        ' The text labels here are 18 high, not 16: Mono's Label draws nothing when its line is taller than the label.
+        Me.Label8.Size = New System.Drawing.Size(148, 18)
         Me.Label8.TabIndex = 890
         Me.Label8.Text = "Workspace Font"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -266,7 +267,7 @@
         Me.Label9.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label9.Location = New System.Drawing.Point(188, 184)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(152, 16)
+        Me.Label9.Size = New System.Drawing.Size(152, 18)
         Me.Label9.TabIndex = 888
         Me.Label9.Text = "Paper Font"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -289,7 +290,7 @@
         Me.Label10.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label10.Location = New System.Drawing.Point(188, 152)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(152, 16)
+        Me.Label10.Size = New System.Drawing.Size(152, 18)
         Me.Label10.TabIndex = 887
         Me.Label10.Text = "Labels"
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -338,7 +339,7 @@
         Me.Label7.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label7.Location = New System.Drawing.Point(24, 216)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(104, 16)
+        Me.Label7.Size = New System.Drawing.Size(104, 18)
         Me.Label7.TabIndex = 880
         Me.Label7.Text = "Workspace"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -374,7 +375,7 @@
         Me.Label3.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label3.Location = New System.Drawing.Point(24, 184)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(104, 16)
+        Me.Label3.Size = New System.Drawing.Size(104, 18)
         Me.Label3.TabIndex = 876
         Me.Label3.Text = "Paper"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -397,7 +398,7 @@
         Me.Label4.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label4.Location = New System.Drawing.Point(24, 152)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(104, 16)
+        Me.Label4.Size = New System.Drawing.Size(104, 18)
         Me.Label4.TabIndex = 873
         Me.Label4.Text = "Gradient 2"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -420,7 +421,7 @@
         Me.Label5.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label5.Location = New System.Drawing.Point(24, 120)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(104, 16)
+        Me.Label5.Size = New System.Drawing.Size(104, 18)
         Me.Label5.TabIndex = 870
         Me.Label5.Text = "Gradient 1"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -528,7 +529,7 @@
         Me.Label2.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label2.Location = New System.Drawing.Point(44, 88)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(100, 16)
+        Me.Label2.Size = New System.Drawing.Size(100, 18)
         Me.Label2.TabIndex = 860
         Me.Label2.Text = "Memories"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -563,7 +564,7 @@
         Me.Label1.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label1.Location = New System.Drawing.Point(44, 56)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(100, 16)
+        Me.Label1.Size = New System.Drawing.Size(100, 18)
         Me.Label1.TabIndex = 857
         Me.Label1.Text = "Memories"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -598,7 +599,7 @@
         Me.Label584.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label584.Location = New System.Drawing.Point(44, 24)
         Me.Label584.Name = "Label584"
-        Me.Label584.Size = New System.Drawing.Size(100, 16)
+        Me.Label584.Size = New System.Drawing.Size(100, 18)
         Me.Label584.TabIndex = 854
         Me.Label584.Text = "Memories"
         Me.Label584.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -670,7 +671,7 @@
         Me.Label11.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label11.Location = New System.Drawing.Point(36, 252)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(200, 16)
+        Me.Label11.Size = New System.Drawing.Size(200, 18)
         Me.Label11.TabIndex = 892
         Me.Label11.Text = "Spell Check Dictionary"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -145,7 +145,8 @@ Partial Class frmSearch
         Me.Label6.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label6.Location = New System.Drawing.Point(4, 48)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(44, 16)
+        ' Start and End are 18 high, not 16: Mono's Label draws nothing when its line is taller than the label.
+        Me.Label6.Size = New System.Drawing.Size(44, 18)
         Me.Label6.TabIndex = 190
         Me.Label6.Text = "End"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -179,7 +180,7 @@ Partial Class frmSearch
         Me.Label1.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Label1.Location = New System.Drawing.Point(4, 20)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(44, 16)
+        Me.Label1.Size = New System.Drawing.Size(44, 18)
         Me.Label1.TabIndex = 180
         Me.Label1.Text = "Start"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
