@@ -1,7 +1,7 @@
 ' Stand-in for the NetSpell spell checker (NetSpell.SpellChecker), which no registry here serves.
 ' It holds only the members the program calls; the spelling work is handed to WeCantSpell.Hunspell
-' with a Hunspell .dic/.aff pair from the dictionary folder, plus the personal word list user.dic
-' kept in the same folder.
+' with a Hunspell .dic from the dictionary folder, its .aff and the personal word list user.dic kept
+' in the folder's Data subfolder, so that the folder itself holds only the dictionaries.
 Imports System.ComponentModel
 Imports System.IO
 Imports System.Text.RegularExpressions
@@ -253,12 +253,14 @@ End Namespace
 Namespace NetSpell.SpellChecker.Dictionary
 
     ''' <summary>
-    ''' The word list: DictionaryFile (a Hunspell .dic, its .aff beside it) in DictionaryFolder, plus
-    ''' the personal words of user.dic (one a line) in the same folder. Initialize (re)loads both.
+    ''' The word list: DictionaryFile (a Hunspell .dic) in DictionaryFolder, with its .aff and the
+    ''' personal words of user.dic (one a line) in the Data subfolder, out of the list of
+    ''' dictionaries that frmProperties makes of DictionaryFolder. Initialize (re)loads both.
     ''' </summary>
     Public Class WordDictionary
         Inherits Component
 
+        Friend Const DataFolder As String = "Data"
         Friend Const UserFile As String = "user.dic"
 
         Private _words As WordList
@@ -271,8 +273,10 @@ Namespace NetSpell.SpellChecker.Dictionary
         End Sub
 
         Public Sub Initialize()
-            Dim words As WordList = WordList.CreateFromFiles(Path.Combine(DictionaryFolder, DictionaryFile))
-            Dim userPath As String = Path.Combine(DictionaryFolder, UserFile)
+            Dim dataPath As String = Path.Combine(DictionaryFolder, DataFolder)
+            Dim words As WordList = WordList.CreateFromFiles(Path.Combine(DictionaryFolder, DictionaryFile),
+                Path.Combine(dataPath, Path.ChangeExtension(DictionaryFile, ".aff")))
+            Dim userPath As String = Path.Combine(dataPath, UserFile)
             If File.Exists(userPath) Then
                 For Each word As String In File.ReadAllLines(userPath)
                     If word.Trim() <> "" Then words.Add(word.Trim())

@@ -57,23 +57,32 @@ Public Class SpellTests
     End Sub
 
     <Fact>
-    Public Sub DictionaryChosenInPropertiesTakesEffect()
-        ' A tiny dictionary that holds the misspellings as words.
-        File.WriteAllText(Path.Combine(DicFolder, "test.aff"), "SET UTF-8" & vbLf)
+    Public Sub DictionaryListedAndChosenInPropertiesIsSavedAndUsed()
+        ' A tiny dictionary that holds the misspellings as words, and a personal word list.
+        File.WriteAllText(Path.Combine(DicFolder, "Data", "test.aff"), "SET UTF-8" & vbLf)
+        File.WriteAllText(Path.Combine(DicFolder, "Data", "user.dic"), "")
         File.WriteAllText(Path.Combine(DicFolder, "test.dic"), "3" & vbLf & "teh" & vbLf & "brwon" & vbLf & "fox" & vbLf)
         Try
             Dim main = NewMain("", "teh brwon fox")
             Assert.NotEmpty(WithDialogs(Sub() main.mnuSpellChecker.PerformClick()))
+            Dim listed As New List(Of String)
             WithDialogs(Sub() main.mnuConfigure.PerformClick(),
                         Sub(f As Form)
                             Dim props = CType(f, RememberWhen.frmProperties)
-                            props.cmbWordDictionary.Text = "test.dic"
+                            For Each item As String In props.cmbWordDictionary.Items
+                                listed.Add(item)
+                            Next
+                            props.cmbWordDictionary.SelectedItem = "test.dic"
                             props.btnClose.PerformClick()
                         End Sub)
+            listed.Sort()
+            Assert.Equal({"en_US.dic", "test.dic"}, listed)
+            Assert.Equal("test.dic", RememberWhen._Public.SpellCheckLanuage)
             Assert.Empty(WithDialogs(Sub() main.mnuSpellChecker.PerformClick()))
             Close(main)
         Finally
-            File.Delete(Path.Combine(DicFolder, "test.aff"))
+            File.Delete(Path.Combine(DicFolder, "Data", "test.aff"))
+            File.Delete(Path.Combine(DicFolder, "Data", "user.dic"))
             File.Delete(Path.Combine(DicFolder, "test.dic"))
         End Try
     End Sub
@@ -93,7 +102,7 @@ Public Class SpellTests
             Assert.Empty(WithDialogs(Sub() main.mnuSpellChecker.PerformClick()))
             Close(main)
         Finally
-            File.Delete(Path.Combine(DicFolder, "user.dic"))
+            File.Delete(Path.Combine(DicFolder, "Data", "user.dic"))
         End Try
     End Sub
 

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Edits the personal word list, one word a line in DIC\user.dic beside the program. The spell-check
+''' Edits the personal word list, one word a line in DIC\Data\user.dic beside the program. The spell-check
 ''' dictionary loads that file on Initialize, so words kept here are no longer flagged.
 ''' </summary>
 Partial Public Class frmEditUserDic
@@ -15,7 +15,7 @@ Partial Public Class frmEditUserDic
     End Sub
 
     Private Function UserDicPath() As String
-        Return Application.StartupPath & "\DIC\user.dic"
+        Return Application.StartupPath & "\DIC\Data\user.dic"
     End Function
 
     ''' <summary>
