@@ -94,11 +94,12 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub PrintSendsThePagesToTheDefaultPrinter()
+    Public Sub PrintSendsThePagesToTheDefaultPrinterAlsoAfterAPreview()
         ' Needs a default printer; with Debian's cups-pdf (see the README) the pages land as a PDF in ~/PDF.
         Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim started As Date = Now
         Dim main = NewMain(60)
+        Preview(main)
         main.mnuPrint.PerformClick()
         Dim pdf As FileInfo = Nothing
         Dim wait As Stopwatch = Stopwatch.StartNew()

@@ -289,7 +289,7 @@ Partial Public Class frmMain
         PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
 
         'bail out if the user clicks cancel
-        If PrintPreviewDialog1.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
+        If PrintPreviewDialog1.ShowDialog() = DialogResult.OK Then Print_Click()
     End Sub
 
     Private Sub btnCalendar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalendar.Click

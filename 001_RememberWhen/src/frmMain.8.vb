@@ -738,6 +738,9 @@ Partial Public Class frmMain
     Private Sub Print_Click()
 
         PrintDocument1.DefaultPageSettings = PageSetupDialog1.PageSettings
+        ' Mono's print preview leaves its own controller on the document, which would take every
+        ' later print; the document gets the standard one back.
+        PrintDocument1.PrintController = New Printing.StandardPrintController
         PrintDocument1.Print()
 
     End Sub

@@ -19,7 +19,22 @@ Partial Public Class frmMain
 
 #Region "Printing"
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+    ''' <summary>
+    ''' libgdiplus's print surface draws text 100/72 times too large against the frames and the
+    ''' band, so each page is drawn on a bitmap the size of the page, three times finer, as the
+    ''' preview draws it, and that bitmap is put on the page.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPageOnBitmap(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Using PageImage As New Bitmap(e.PageBounds.Width * 3, e.PageBounds.Height * 3), PageG As Graphics = Graphics.FromImage(PageImage)
+            PageG.ScaleTransform(3, 3)
+            Dim PageArgs As New PrintPageEventArgs(PageG, e.MarginBounds, e.PageBounds, e.PageSettings)
+            PrintDocument1_PrintPage(sender, PageArgs)
+            e.Graphics.DrawImage(PageImage, e.PageBounds)
+            e.HasMorePages = PageArgs.HasMorePages
+        End Using
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim Header As String
         Dim TmpImage As Object = New Bitmap(650, 45)
         Dim TmpG As Graphics
