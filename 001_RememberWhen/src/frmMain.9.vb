@@ -20,9 +20,9 @@ Partial Public Class frmMain
 #Region "Printing"
 
     ''' <summary>
-    ''' libgdiplus's print surface draws text 100/72 times too large against the frames and the
-    ''' band, so each page is drawn on a bitmap the size of the page, three times finer, as the
-    ''' preview draws it, and that bitmap is put on the page.
+    ''' Mono's print surface (libgdiplus) draws text 100/72 times too large against the frames and
+    ''' the band, so each page, the preview's too, is drawn on a bitmap the size of the page, three
+    ''' times finer, and that bitmap is put on the page.
     ''' </summary>
     Private Sub PrintDocument1_PrintPageOnBitmap(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Using PageImage As New Bitmap(e.PageBounds.Width * 3, e.PageBounds.Height * 3), PageG As Graphics = Graphics.FromImage(PageImage)
