@@ -132,5 +132,14 @@ Module MyDataGrid
             End If
         End Sub
 
+        ''' <summary>
+        ''' Mono's DataGridBoolColumn starts with its edited row at 0, not -1, and so draws row 0's
+        ''' box from an empty edit state instead of the row's flag; -1 says no row is being edited.
+        ''' </summary>
+        Public Shared Sub NoRowEdited(ByVal column As DataGridBoolColumn)
+            Dim EditingRow As Reflection.FieldInfo = GetType(DataGridBoolColumn).GetField("editing_row", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If EditingRow IsNot Nothing Then EditingRow.SetValue(column, -1)
+        End Sub
+
     End Class
 End Module

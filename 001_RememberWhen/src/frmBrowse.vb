@@ -52,10 +52,7 @@ Partial Public Class frmBrowse
         BoolColumnStyle.Width = 50 'Column Width
         BoolColumnStyle.NullText = "" 'Define NullText
         BoolColumnStyle.Alignment = HorizontalAlignment.Center 'Alignment
-        ' Mono's DataGridBoolColumn starts with its edited row at 0, not -1, and so drew row 0's box
-        ' from an empty edit state instead of the row's flag; -1 says no row is being edited.
-        Dim EditingRow As Reflection.FieldInfo = GetType(DataGridBoolColumn).GetField("editing_row", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        If EditingRow IsNot Nothing Then EditingRow.SetValue(BoolColumnStyle, -1)
+        MyDataGrid.a.NoRowEdited(BoolColumnStyle) ' so that row 0 shows its own flag under Mono
 
         MemoryTableStyle.GridColumnStyles.Add(BoolColumnStyle) 'Add Column Style to TableStyle
 

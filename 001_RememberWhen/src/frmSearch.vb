@@ -96,10 +96,7 @@ Public Class frmSearch
         tcDraft.Width = 50
         tcDraft.NullText = ""
         tcDraft.Alignment = HorizontalAlignment.Center
-        ' Mono's DataGridBoolColumn starts with its edited row at 0, not -1, and so drew row 0's box
-        ' from an empty edit state instead of the row's flag; -1 says no row is being edited.
-        Dim EditingRow As Reflection.FieldInfo = GetType(DataGridBoolColumn).GetField("editing_row", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        If EditingRow IsNot Nothing Then EditingRow.SetValue(tcDraft, -1)
+        MyDataGrid.a.NoRowEdited(tcDraft) ' so that row 0 shows its own flag under Mono
         tsMemory.GridColumnStyles.Add(tcDraft)
 
         Dim tcSubject As New DataGridTextBoxColumn()
