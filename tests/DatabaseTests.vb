@@ -82,7 +82,7 @@ Public Class DatabaseTests
         Assert.Equal("", main.txtSubject.Text)
         WithDialogs(Sub() main.mnuFileOpen.PerformClick(), Sub(f As Form) CType(f, frmBrowse).btnOK.PerformClick())
         Assert.Equal("Beach day", main.txtSubject.Text)
-        Assert.Equal("We swam", main.txtInfo.Text.TrimEnd())
+        Assert.Equal("We swam", main.txtInfo.Text)
         Assert.Equal(#3/5/2024#.ToShortDateString(), main.txtEnterDate.Text)
         Assert.True(main.cbReview.Checked)
         ' A stored memory is updated in place.
@@ -90,6 +90,7 @@ Public Class DatabaseTests
         Assert.True(main.mnuFileSave.Enabled)
         main.mnuFileSave.PerformClick()
         Assert.Equal("Beach", New OleDbCommand("select Subject from Memory", cn).ExecuteScalar())
+        Assert.Equal("We swam", New OleDbCommand("select InfoText from Memory", cn).ExecuteScalar())
         WithDialogs(Sub() main.mnuFileDelete.PerformClick(), Answer(DialogResult.Yes))
         Assert.Equal(0, Count("Memory"))
         Close(main)

@@ -91,6 +91,21 @@ Public Class RichTextBoxEx
     End Property
 
     ''' <summary>
+    ''' The text as RTF. Mono's writer, like Windows', ends the last line with \par, but Mono's
+    ''' reader makes a line break of every \par, so each trip through Rtf (opening a memory, Undo,
+    ''' Redo, the print copy) added an empty line to the end. The last \par is left out before
+    ''' the RTF is read, which also reads memories saved before this without their added line.
+    ''' </summary>
+    Public Shadows Property Rtf() As String
+        Get
+            Return MyBase.Rtf
+        End Get
+        Set(ByVal value As String)
+            MyBase.Rtf = System.Text.RegularExpressions.Regex.Replace(value, "\\par\s*}\s*$", "}")
+        End Set
+    End Property
+
+    ''' <summary>
     ''' A Windows rich edit box starts the new line as Enter goes down, so frmMain, whose
     ''' KeyPreview swallows the Enter character, still gets new lines. Mono's box waits for that
     ''' character, which never comes, so the line break is put in here when the key goes down.
@@ -176,7 +191,7 @@ Public Class RichTextBoxEx
     ' The box's text is copied into a hidden RichTextBox through its RTF and read there one
     ' character at a time, so the visible selection and its events are left alone.
     Private Sub KeepPrintText()
-        Using Copy As New RichTextBox
+        Using Copy As New RichTextBoxEx
             Copy.Font = Font
             Copy.ForeColor = ForeColor
             Copy.Rtf = Rtf
