@@ -45,7 +45,7 @@ Module ModImageFunctions
 
 			' We create a new bitmap that will store the resized image.
 
-			NewImage = New Bitmap(NewWidth, NewHeight, .PixelFormat)
+			NewImage = New Bitmap(NewWidth, NewHeight, If((.PixelFormat And System.Drawing.Imaging.PixelFormat.Indexed) <> 0, System.Drawing.Imaging.PixelFormat.Format32bppArgb, .PixelFormat))
 
 			' We calculate the two parameters needed for the resampling process, which 
 			' are the width and height ratios of the source and target images.
@@ -203,7 +203,7 @@ Module ModImageFunctions
 
 			'******INIT IMAGE**********************
 			' We create a new bitmap that will store the resized image.
-			NewImage = New Bitmap(NewWidth, NewHeight, .PixelFormat)
+			NewImage = New Bitmap(NewWidth, NewHeight, If((.PixelFormat And System.Drawing.Imaging.PixelFormat.Indexed) <> 0, System.Drawing.Imaging.PixelFormat.Format32bppArgb, .PixelFormat))
 
 			' We calculate the two parameters needed for the resampling process, which 
 			' are the width and height ratios of the source and target images.
