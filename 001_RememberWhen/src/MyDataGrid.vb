@@ -82,6 +82,10 @@ Module MyDataGrid
 			End Get
 			Set(ByVal Value As VScrollBar)
 				aBackColorMask = Value
+				If Not Value Is Nothing Then
+					VertScrollBar.BackColor = Value.BackColor
+					VertScrollBar.ForeColor = Value.ForeColor
+				End If
 			End Set
 		End Property
 
@@ -91,6 +95,10 @@ Module MyDataGrid
             End Get
             Set(ByVal Value As HScrollBar)
                 aBackColorMask2 = Value
+                If Not Value Is Nothing Then
+                    HorizScrollBar.BackColor = Value.BackColor
+                    HorizScrollBar.ForeColor = Value.ForeColor
+                End If
             End Set
         End Property
 
