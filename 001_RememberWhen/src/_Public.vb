@@ -294,6 +294,8 @@ Module _Public
             SQLAdapter.Update(MemoryTable)
         Catch exc As Exception
             MessageBox.Show(exc.ToString)
+            ' A new memory that was not stored has no ID, and must not take the largest one.
+            If SetID Then Throw
         End Try
         SQLCommand.ExecuteNonQuery()
         If SetID Then
@@ -346,7 +348,7 @@ Module _Public
             Else
                 i = 1
                 Memory_ID = MemoryRow.Item("Memory_ID")
-                MemoryRow.Delete()
+                If arrCategory_ID.GetUpperBound(0) <> 0 Then MemoryRow.Delete()
             End If
         Next
     End Sub

@@ -340,7 +340,13 @@ Partial Public Class frmMain
         ' A new row gets its ID from SetMemory(True). Category links added before the first save
         ' were stamped with the old CurrentMemory_ID, so the loop below rewrites them.
         If MemoryTable.Rows(0).RowState = DataRowState.Added Then
-            CurrentMemory_ID = SetMemory(True)
+            Try
+                CurrentMemory_ID = SetMemory(True)
+            Catch
+                ' SetMemory has shown the error. The memory stays on screen, not saved.
+                Cursor = Cursors.Default
+                Exit Sub
+            End Try
         Else
             SetMemory(False)
         End If
