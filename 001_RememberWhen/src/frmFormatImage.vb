@@ -26,6 +26,8 @@ Public Class frmFormatImage
     ' Vertical mode runs the first colour at the top to the second at the bottom.
     Dim gRect As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, clrGadient1, clrGadient2, UPPER_RIGHT)
     g.FillRectangle(gRect, Me.ClientRectangle)
+    gRect.Dispose()
+    g.Dispose()
     Me.BackgroundImage = bmp
   End Sub
   Private Sub SetLabelColors()
