@@ -459,7 +459,7 @@ Partial Public Class frmMain
                 MemoryRow.Delete()
                 SetMemory(False)
 
-                For CRowCount = 0 To MemCatTable.Rows.Count - 1
+                For CRowCount = MemCatTable.Rows.Count - 1 To 0 Step -1
                     MemCatRow = MemCatTable.Rows(CRowCount)
                     If MemCatRow.RowState <> DataRowState.Deleted Then MemCatRow.Delete()
                 Next
@@ -567,10 +567,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Copy_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim mycb As IDataObject = Clipboard.GetDataObject
-
         If Me.ActiveControl Is txtSubject Then
-            If mycb.GetDataPresent(DataFormats.Text) Then
+            If txtSubject.SelectionLength > 0 Then
                 txtSubject.Copy()
             End If
         Else
@@ -584,10 +582,8 @@ Partial Public Class frmMain
 
     Private Sub Cut_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        Dim mycb As IDataObject = Clipboard.GetDataObject
-
         If Me.ActiveControl Is txtSubject Then
-            If mycb.GetDataPresent(DataFormats.Text) Then
+            If txtSubject.SelectionLength > 0 Then
                 txtSubject.Cut()
             End If
         Else
