@@ -139,6 +139,19 @@ Public Class DatabaseTests
         Assert.Equal(1, Count("Category"))
         Assert.Equal(0, Count("MemCat"))
         Assert.Equal(0, main.lbMemCat.Items.Count)
+        ' Select with its subcategories takes the category itself too; deleting the memory drops the links not yet saved.
+        AddCategory("Beach", 0, CInt(Node(main, "Family").Tag), main.TreeView1)
+        main.TreeView1.SelectedNode = Node(main, "Family")
+        main.mnuCategorySelectAll.PerformClick()
+        Assert.Equal({"Family", "Family.Beach"}, main.lbMemCat.Items.Cast(Of String)())
+        WithDialogs(Sub() main.mnuFileDelete.PerformClick(), Answer(DialogResult.Yes))
+        Assert.Equal(0, Count("Memory"))
+        ' Deleting a category deletes the links of its subcategories too.
+        Store(main, Now, "Swim", categories:={Node(main, "Beach")})
+        main.TreeView1.SelectedNode = Node(main, "Family")
+        WithDialogs(Sub() main.mnuCategoryDelete.PerformClick(), Answer(DialogResult.OK))
+        Assert.Equal(0, Count("Category"))
+        Assert.Equal(0, Count("MemCat"))
         Close(main)
     End Sub
 

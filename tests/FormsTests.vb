@@ -62,6 +62,13 @@ Public Class FormsTests
         Next
         WithDialogs(Sub() main.mnuFileNew.PerformClick(), Sub(f As Form) CType(f, frmNotSavedContinue).btnNo.PerformClick())
         Assert.Equal("", main.txtSubject.Text)
+        ' A stored memory whose save fails stays open: the calendar does not open over it.
+        main.txtSubject.Text = "Picnic"
+        main.txtInfo.Text = "Sandwiches"
+        main.mnuFileSave.PerformClick()
+        main.txtSubject.Text = ""
+        Dim refused = WithDialogs(Sub() main.mnuCalendarView.PerformClick(), Answer(DialogResult.OK))
+        Assert.Contains("A subject is required", refused.Single())
         Close(main)
     End Sub
 

@@ -58,6 +58,9 @@ Partial Public Class frmMain
 
         ' The 650x45 gradient band is drawn at its own size, 65 units above the top margin.
         e.Graphics.DrawImage(TmpImage, e.MarginBounds.Left, e.MarginBounds.Top - 65, 650, 45)
+        TmpLg.Dispose()
+        TmpG.Dispose()
+        CType(TmpImage, Bitmap).Dispose()
         ' The title uses formAbout's Label6 font, so formAbout must already exist when printing.
         e.Graphics.DrawString("Remember When... ", formAbout.Label6.Font, TmpBrush, e.MarginBounds.Left + 140, e.MarginBounds.Top - 65)
         e.Graphics.DrawString(txtSubject.Text, txtSubject.Font, TmpBrush, e.MarginBounds.Left, e.MarginBounds.Top - 20)
@@ -293,8 +296,10 @@ Partial Public Class frmMain
             If btnSave.Enabled Then
                 'if file changed
                 Save_Click()
-                ' The calendar opens here whatever the outcome of the save.
-                CalendarView()
+                ' The calendar opens here only after a successful save.
+                If btnSave.Enabled = False Then
+                    CalendarView()
+                End If
             Else
                 'if file unchanged
                 CalendarView()
@@ -419,7 +424,9 @@ Partial Public Class frmMain
                     formFormatImage.Show()
 
                     'The formFormatImage is shown because resizing an image from file is very slow
-                    myBitmap = myTrueResize(myBitmap, CInt(myBitmap.Width * Percent), CInt(myBitmap.Height * Percent), formFormatImage.ProgressBar1)
+                    Dim Resized As System.Drawing.Bitmap = myTrueResize(myBitmap, CInt(myBitmap.Width * Percent), CInt(myBitmap.Height * Percent), formFormatImage.ProgressBar1)
+                    If Resized IsNot myBitmap Then myBitmap.Dispose()
+                    myBitmap = Resized
                     formFormatImage.Hide()
                     Me.Cursor = System.Windows.Forms.Cursors.Default
                 End If
@@ -433,7 +440,12 @@ Partial Public Class frmMain
                     Me.AddUndoInfo()
                     txtInfo.Paste()
                 End If
+                myBitmap.Dispose()
             Catch ex As Exception
+                formFormatImage.Hide()
+                Me.Cursor = System.Windows.Forms.Cursors.Default
+                MessageBox.Show(ex.Message, "Image Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
             End Try
         End If
         Call SetSaveButtons(True)
@@ -495,6 +507,7 @@ Partial Public Class frmMain
             For i As Integer = 1 To TreeView1.SelectedNode.GetNodeCount(True)
                 TreeView1.SelectedNode.Expand()
                 TreeView1.SelectedNode = TreeView1.SelectedNode.NextVisibleNode
+                RemoveAllMemCat(CInt(TreeView1.SelectedNode.Tag))
                 DeleteCategory(CInt(TreeView1.SelectedNode.Tag))
             Next
             ' The tree is rebuilt, and this memory's category list reloaded, because the rows
@@ -514,6 +527,7 @@ Partial Public Class frmMain
 
     Private Sub mnuCategorySelectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCategorySelectAll.Click
         'select this category and its sub-categories
+        CatSelect()
         For i As Integer = 1 To TreeView1.SelectedNode.GetNodeCount(True)
             TreeView1.SelectedNode.Expand()
             TreeView1.SelectedNode = TreeView1.SelectedNode.NextVisibleNode
