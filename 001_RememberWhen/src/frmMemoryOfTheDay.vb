@@ -41,7 +41,11 @@ Public Class frmMemoryOfTheDay
             Dim LGBrush As New LinearGradientBrush(RectRgn, clrGadient2, clrGadient1, LinearGradientMode.Horizontal)
 
             g.FillRectangle(LGBrush, RectRgn)
+            LGBrush.Dispose()
+            g.Dispose()
+            Dim OldBmp As Image = Label6.BackgroundImage
             Label6.BackgroundImage = OBmp
+            If OldBmp IsNot Nothing Then OldBmp.Dispose()
 
         End If
     End Sub
@@ -54,19 +58,25 @@ Public Class frmMemoryOfTheDay
             Dim LGBrush As New LinearGradientBrush(RectRgn, clrGadient1, clrGadient2, LinearGradientMode.Vertical)
 
             g.FillRectangle(LGBrush, RectRgn)
+            LGBrush.Dispose()
+            g.Dispose()
+            Dim OldBmp As Image = Panel1.BackgroundImage
             Panel1.BackgroundImage = OBmp
+            If OldBmp IsNot Nothing Then OldBmp.Dispose()
 
         End If
     End Sub
     Private Sub SetPanel2Gradient()
-        If Panel1.Width > 0 And Panel1.Height > 0 Then
-            Dim OBmp As New Bitmap(Panel1.Width, Panel1.Height)
+        If Panel2.Width > 0 And Panel2.Height > 0 Then
+            Dim OBmp As New Bitmap(Panel2.Width, Panel2.Height)
             Dim RectRgn As New System.Drawing.Rectangle(0, 0, Panel2.Width, Panel2.Height)
             Dim g As Graphics = Graphics.FromImage(OBmp)
 
             Dim LGBrush As New LinearGradientBrush(RectRgn, clrGadient2, clrGadient1, LinearGradientMode.Vertical)
 
             g.FillRectangle(LGBrush, RectRgn)
+            LGBrush.Dispose()
+            g.Dispose()
             Panel2.BackgroundImage = OBmp
 
         End If
