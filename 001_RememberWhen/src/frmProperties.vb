@@ -42,8 +42,12 @@ Public Class frmProperties
             ctrBrush = New Drawing2D.LinearGradientBrush(ctrRect, _
                 _Public.clrGadient2, _Public.clrGadient1, Drawing2D.LinearGradientMode.Horizontal)
             ctrCanvas.FillRectangle(ctrBrush, ctrRect)
+            ctrBrush.Dispose()
+            ctrCanvas.Dispose()
 
+            Dim oldImage As Image = Label6.BackgroundImage
             Label6.BackgroundImage = ctrBackground
+            If Not oldImage Is Nothing Then oldImage.Dispose()
         End If
     End Sub
     Private Sub SetPanel2Gradient()
@@ -61,8 +65,12 @@ Public Class frmProperties
             ctrBrush = New Drawing2D.LinearGradientBrush(ctrRect, _
                 _Public.clrGadient2, _Public.clrGadient1, Drawing2D.LinearGradientMode.Vertical)
             ctrCanvas.FillRectangle(ctrBrush, ctrRect)
+            ctrBrush.Dispose()
+            ctrCanvas.Dispose()
 
+            Dim oldImage As Image = Panel2.BackgroundImage
             Panel2.BackgroundImage = ctrBackground
+            If Not oldImage Is Nothing Then oldImage.Dispose()
         End If
     End Sub
     Private Sub SetPanel1Gradient()
@@ -79,8 +87,12 @@ Public Class frmProperties
             ctrBrush = New Drawing2D.LinearGradientBrush(ctrRect, _
                 _Public.clrGadient1, _Public.clrGadient2, Drawing2D.LinearGradientMode.Vertical)
             ctrCanvas.FillRectangle(ctrBrush, ctrRect)
+            ctrBrush.Dispose()
+            ctrCanvas.Dispose()
 
+            Dim oldImage As Image = Panel1.BackgroundImage
             Panel1.BackgroundImage = ctrBackground
+            If Not oldImage Is Nothing Then oldImage.Dispose()
         End If
     End Sub
 #End Region
