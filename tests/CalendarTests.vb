@@ -102,7 +102,7 @@ Public Class CalendarTests
                                                          f.DialogResult = DialogResult.Cancel
                                                      End Sub)
         Assert.Equal(2, seen.Count)
-        Assert.Contains("3/6/" & Year, seen(1))
+        Assert.Contains(New Date(Year, 3, 6).ToShortDateString(), seen(1))
         Assert.Equal(2, rows)
         ' Cancelling the grid starts a new memory.
         Assert.Equal(DataRowState.Added, _Public.MemoryTable.Rows(0).RowState)

@@ -261,13 +261,21 @@ Public Class DatabaseTests
                         search.rbAll.Checked = True
                         search.cbDataSearch.Checked = True
                         search.txtStartDate.Text = "3/5/2024" : search.txtEndDate.Text = "3/6/2024" : find()
+                        ' The labels hold dates as the locale writes them, also day first.
+                        Dim before = Threading.Thread.CurrentThread.CurrentCulture
+                        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                        Try
+                            search.txtStartDate.Text = #3/5/2024#.ToShortDateString() : search.txtEndDate.Text = #3/6/2024#.ToShortDateString() : find()
+                        Finally
+                            Threading.Thread.CurrentThread.CurrentCulture = before
+                        End Try
                         search.cbDataSearch.Checked = False
                         search.txtSubject.Text = "trip beach" : find()
                         search.txtSubject.Clear()
                         search.txtInfo.Text = "snow" : find()
                         search.btnOK.PerformClick()
                     End Sub)
-        Assert.Equal({"Beach trip", "Beach party,Mountain trip", "Beach trip,Mountain trip", "Beach trip", "Mountain trip"}, found)
+        Assert.Equal({"Beach trip", "Beach party,Mountain trip", "Beach trip,Mountain trip", "Beach trip,Mountain trip", "Beach trip", "Mountain trip"}, found)
         Assert.Equal("Mountain trip", main.txtSubject.Text)
         Close(main)
     End Sub

@@ -356,8 +356,8 @@ Partial Public Class frmMain
             Else
                 'More than one memory
                 'This custom data grid is called to view multiple results and select one
-                formSearch.txtStartDate.Text = NewDate
-                formSearch.txtEndDate.Text = NewDate
+                formSearch.txtStartDate.Text = Date.Parse(NewDate, System.Globalization.CultureInfo.InvariantCulture).ToShortDateString
+                formSearch.txtEndDate.Text = Date.Parse(NewDate, System.Globalization.CultureInfo.InvariantCulture).ToShortDateString
                 formSearch.ShowForm(True)
                 If formSearch.DialogResult = DialogResult.OK Then
                     'normal case: select one of these memories and then display it

@@ -55,8 +55,12 @@ Public Class frmSearch
             Dim g As Graphics = Graphics.FromImage(b)
             Dim lgbrush As New Drawing2D.LinearGradientBrush(r, clrGadient2, clrGadient1, Drawing2D.LinearGradientMode.Vertical)
             g.FillRectangle(lgbrush, r)
+            lgbrush.Dispose()
+            g.Dispose()
 
+            Dim oldImage As Image = Panel1.BackgroundImage
             Panel1.BackgroundImage = b
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -69,8 +73,12 @@ Public Class frmSearch
             Dim g As Graphics = Graphics.FromImage(b)
             Dim lgbrush As New Drawing2D.LinearGradientBrush(r, clrGadient2, clrGadient1, Drawing2D.LinearGradientMode.Vertical)
             g.FillRectangle(lgbrush, r)
+            lgbrush.Dispose()
+            g.Dispose()
 
+            Dim oldImage As Image = Panel2.BackgroundImage
             Panel2.BackgroundImage = b
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -197,9 +205,9 @@ Public Class frmSearch
         End If
 
         If cbDataSearch.Checked Then
-            ' Each clause is wrapped in # delimiters as a date literal, so both labels must hold a
-            ' parseable date when cbDataSearch is checked. Both ends are inclusive.
-            sWhere = AddToWhere(sWhere, "MemoryDate >= #" + txtStartDate.Text + "# And MemoryDate <= #" + txtEndDate.Text + "#")
+            ' Each clause is wrapped in # delimiters as a month-first date literal, so both labels must
+            ' hold a parseable date when cbDataSearch is checked. Both ends are inclusive.
+            sWhere = AddToWhere(sWhere, "MemoryDate >= #" + CDate(txtStartDate.Text).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) + "# And MemoryDate <= #" + CDate(txtEndDate.Text).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) + "#")
         End If
 
         ' Each space-separated word adds its own Like clause. For example, "beach trip" adds one
