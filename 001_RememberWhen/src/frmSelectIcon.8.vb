@@ -304,9 +304,13 @@ Partial Public Class frmSelectIcon
         ' colour across its width.
         Dim b As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, _Public.clrGadient1, _Public.clrGadient2, System.Drawing.Drawing2D.LinearGradientMode.Vertical)
         gphs.FillRectangle(b, Me.ClientRectangle)
+        b.Dispose()
+        gphs.Dispose()
 
         ' Each call builds a new bitmap and replaces the previous background image.
+        Dim oldImage As System.Drawing.Image = Me.BackgroundImage
         Me.BackgroundImage = gBitmap
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
 
     End Sub
