@@ -62,7 +62,11 @@ Partial Public Class frmMain
             Dim myGraph As Graphics = Graphics.FromImage(backimage)
             Dim GradientToPaint As New Drawing2D.LinearGradientBrush(rectBackImage, _Public.clrGadient2, _Public.clrGadient1, Drawing2D.LinearGradientMode.Vertical)
             myGraph.FillRectangle(GradientToPaint, rectBackImage) ' fill back in
+            GradientToPaint.Dispose()
+            myGraph.Dispose()
+            Dim oldImage As Image = Panel1.BackgroundImage
             Panel1.BackgroundImage = backimage
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -73,7 +77,11 @@ Partial Public Class frmMain
             Dim myGraph As Graphics = Graphics.FromImage(backimage)
             Dim GradientToPaint As New Drawing2D.LinearGradientBrush(rectBackImage, _Public.clrGadient1, _Public.clrGadient2, Drawing2D.LinearGradientMode.Vertical)
             myGraph.FillRectangle(GradientToPaint, rectBackImage) ' fill back in
+            GradientToPaint.Dispose()
+            myGraph.Dispose()
+            Dim oldImage As Image = Panel3.BackgroundImage
             Panel3.BackgroundImage = backimage
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -88,7 +96,11 @@ Partial Public Class frmMain
             Dim myGraph As Graphics = Graphics.FromImage(backimage)
             Dim GradientToPaint As New Drawing2D.LinearGradientBrush(rectBackImage, _Public.clrGadient2, _Public.clrGadient1, Drawing2D.LinearGradientMode.Horizontal)
             myGraph.FillRectangle(GradientToPaint, rectBackImage) ' fill back in
+            GradientToPaint.Dispose()
+            myGraph.Dispose()
+            Dim oldImage As Image = Panel5.BackgroundImage
             Panel5.BackgroundImage = backimage
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -99,7 +111,11 @@ Partial Public Class frmMain
             Dim myGraph As Graphics = Graphics.FromImage(backimage)
             Dim GradientToPaint As New Drawing2D.LinearGradientBrush(rectBackImage, _Public.clrGadient1, _Public.clrGadient2, Drawing2D.LinearGradientMode.Horizontal)
             myGraph.FillRectangle(GradientToPaint, rectBackImage) ' fill back in
+            GradientToPaint.Dispose()
+            myGraph.Dispose()
+            Dim oldImage As Image = Label6.BackgroundImage
             Label6.BackgroundImage = backimage
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -110,7 +126,11 @@ Partial Public Class frmMain
             Dim myGraph As Graphics = Graphics.FromImage(backimage)
             Dim GradientToPaint As New Drawing2D.LinearGradientBrush(rectBackImage, _Public.clrGadient1, _Public.clrGadient2, Drawing2D.LinearGradientMode.Horizontal)
             myGraph.FillRectangle(GradientToPaint, rectBackImage) ' fill back in
+            GradientToPaint.Dispose()
+            myGraph.Dispose()
+            Dim oldImage As Image = Label3.BackgroundImage
             Label3.BackgroundImage = backimage
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
