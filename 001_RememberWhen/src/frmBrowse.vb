@@ -230,8 +230,12 @@ Partial Public Class frmBrowse
             Dim MyLinearGradientBrush As New _
                         System.Drawing.Drawing2D.LinearGradientBrush(grRect, clrGadient2, clrGadient1, System.Drawing.Drawing2D.LinearGradientMode.Vertical)
             newGraphics.FillRectangle(MyLinearGradientBrush, grRect)
+            MyLinearGradientBrush.Dispose()
+            newGraphics.Dispose()
 
+            Dim oldImage As Image = Me.Panel2.BackgroundImage
             Me.Panel2.BackgroundImage = bmp
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -253,8 +257,12 @@ Partial Public Class frmBrowse
             Dim MyLinearGradientBrush As New _
                         System.Drawing.Drawing2D.LinearGradientBrush(grRect, clrGadient1, clrGadient2, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
             newGraphics.FillRectangle(MyLinearGradientBrush, grRect)
+            MyLinearGradientBrush.Dispose()
+            newGraphics.Dispose()
 
+            Dim oldImage As Image = Me.Label6.BackgroundImage
             Me.Label6.BackgroundImage = bmp
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -268,8 +276,12 @@ Partial Public Class frmBrowse
             Dim MyLinearGradientBrush As New _
                         System.Drawing.Drawing2D.LinearGradientBrush(grRect, clrGadient1, clrGadient2, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
             newGraphics.FillRectangle(MyLinearGradientBrush, grRect)
+            MyLinearGradientBrush.Dispose()
+            newGraphics.Dispose()
 
+            Dim oldImage As Image = Me.Label3.BackgroundImage
             Me.Label3.BackgroundImage = bmp
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
