@@ -126,7 +126,11 @@ Partial Public Class frmSelectIcon
                 Dim lgBrush As New System.Drawing.Drawing2D.LinearGradientBrush _
                   (r, clrGadient1, clrGadient2, System.Drawing.Drawing2D.LinearGradientMode.Vertical)
                 .FillRectangle(lgBrush, r)
+                lgBrush.Dispose()
+                .Dispose()
+                Dim oldImage As Image = Panel1000.BackgroundImage
                 Panel1000.BackgroundImage = tImage
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End With
         End If
     End Sub
