@@ -26,6 +26,8 @@ Public Class frmAbout
         Dim g As Graphics = Graphics.FromImage(bm)
         Dim lgbr As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, clrGadient1, clrGadient2, 1)
         g.FillRectangle(lgbr, Me.ClientRectangle)
+        lgbr.Dispose()
+        g.Dispose()
         Me.BackgroundImage = bm
     End Sub
 

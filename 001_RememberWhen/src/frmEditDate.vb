@@ -22,6 +22,8 @@ Partial Public Class frmEditDate
         Dim g As Graphics = Graphics.FromImage(b)
         Dim br As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, clrGadient1, clrGadient2, System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
         g.FillRectangle(br, Me.ClientRectangle)
+        br.Dispose()
+        g.Dispose()
         Me.BackgroundImage = b
     End Sub
 
