@@ -139,6 +139,19 @@ Public Class DatabaseTests
         Assert.Equal(1, Count("Category"))
         Assert.Equal(0, Count("MemCat"))
         Assert.Equal(0, main.lbMemCat.Items.Count)
+        ' Select with its subcategories takes the category itself too; deleting the memory drops the links not yet saved.
+        AddCategory("Beach", 0, CInt(Node(main, "Family").Tag), main.TreeView1)
+        main.TreeView1.SelectedNode = Node(main, "Family")
+        main.mnuCategorySelectAll.PerformClick()
+        Assert.Equal({"Family", "Family.Beach"}, main.lbMemCat.Items.Cast(Of String)())
+        WithDialogs(Sub() main.mnuFileDelete.PerformClick(), Answer(DialogResult.Yes))
+        Assert.Equal(0, Count("Memory"))
+        ' Deleting a category deletes the links of its subcategories too.
+        Store(main, Now, "Swim", categories:={Node(main, "Beach")})
+        main.TreeView1.SelectedNode = Node(main, "Family")
+        WithDialogs(Sub() main.mnuCategoryDelete.PerformClick(), Answer(DialogResult.OK))
+        Assert.Equal(0, Count("Category"))
+        Assert.Equal(0, Count("MemCat"))
         Close(main)
     End Sub
 
@@ -248,13 +261,21 @@ Public Class DatabaseTests
                         search.rbAll.Checked = True
                         search.cbDataSearch.Checked = True
                         search.txtStartDate.Text = "3/5/2024" : search.txtEndDate.Text = "3/6/2024" : find()
+                        ' The labels hold dates as the locale writes them, also day first.
+                        Dim before = Threading.Thread.CurrentThread.CurrentCulture
+                        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                        Try
+                            search.txtStartDate.Text = #3/5/2024#.ToShortDateString() : search.txtEndDate.Text = #3/6/2024#.ToShortDateString() : find()
+                        Finally
+                            Threading.Thread.CurrentThread.CurrentCulture = before
+                        End Try
                         search.cbDataSearch.Checked = False
                         search.txtSubject.Text = "trip beach" : find()
                         search.txtSubject.Clear()
                         search.txtInfo.Text = "snow" : find()
                         search.btnOK.PerformClick()
                     End Sub)
-        Assert.Equal({"Beach trip", "Beach party,Mountain trip", "Beach trip,Mountain trip", "Beach trip", "Mountain trip"}, found)
+        Assert.Equal({"Beach trip", "Beach party,Mountain trip", "Beach trip,Mountain trip", "Beach trip,Mountain trip", "Beach trip", "Mountain trip"}, found)
         Assert.Equal("Mountain trip", main.txtSubject.Text)
         Close(main)
     End Sub

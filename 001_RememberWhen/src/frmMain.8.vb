@@ -340,7 +340,13 @@ Partial Public Class frmMain
         ' A new row gets its ID from SetMemory(True). Category links added before the first save
         ' were stamped with the old CurrentMemory_ID, so the loop below rewrites them.
         If MemoryTable.Rows(0).RowState = DataRowState.Added Then
-            CurrentMemory_ID = SetMemory(True)
+            Try
+                CurrentMemory_ID = SetMemory(True)
+            Catch
+                ' SetMemory has shown the error. The memory stays on screen, not saved.
+                Cursor = Cursors.Default
+                Exit Sub
+            End Try
         Else
             SetMemory(False)
         End If
@@ -453,7 +459,7 @@ Partial Public Class frmMain
                 MemoryRow.Delete()
                 SetMemory(False)
 
-                For CRowCount = 0 To MemCatTable.Rows.Count - 1
+                For CRowCount = MemCatTable.Rows.Count - 1 To 0 Step -1
                     MemCatRow = MemCatTable.Rows(CRowCount)
                     If MemCatRow.RowState <> DataRowState.Deleted Then MemCatRow.Delete()
                 Next
@@ -561,10 +567,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Copy_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim mycb As IDataObject = Clipboard.GetDataObject
-
         If Me.ActiveControl Is txtSubject Then
-            If mycb.GetDataPresent(DataFormats.Text) Then
+            If txtSubject.SelectionLength > 0 Then
                 txtSubject.Copy()
             End If
         Else
@@ -578,10 +582,8 @@ Partial Public Class frmMain
 
     Private Sub Cut_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        Dim mycb As IDataObject = Clipboard.GetDataObject
-
         If Me.ActiveControl Is txtSubject Then
-            If mycb.GetDataPresent(DataFormats.Text) Then
+            If txtSubject.SelectionLength > 0 Then
                 txtSubject.Cut()
             End If
         Else
