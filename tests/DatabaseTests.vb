@@ -228,7 +228,7 @@ Public Class DatabaseTests
                     Sub(f As Form)
                         Dim grid = CType(f, frmBrowse).dgMemory
                         Dim cell = grid.GetCellBounds(1, 2)
-                        GetType(MyDataGrid.a).GetMethod("OnMouseDown", Hidden).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)})
+                        GetType(MyDataGrid.RowSelectGrid).GetMethod("OnMouseDown", Hidden).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)})
                         CType(f, frmBrowse).btnOK.PerformClick()
                     End Sub)
         Assert.Equal("Mountain hike", main.txtSubject.Text)

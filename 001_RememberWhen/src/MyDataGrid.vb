@@ -5,7 +5,7 @@ Imports System.Drawing
 
 Module MyDataGrid
 
-	Public Class a
+	Public Class RowSelectGrid
 		Inherits System.Windows.Forms.DataGrid
 
 	    Private Const OFFSET As Integer = 5

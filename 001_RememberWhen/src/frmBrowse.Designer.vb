@@ -41,7 +41,7 @@ Partial Class frmBrowse
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.btnCancel = New System.Windows.Forms.Button
         Me.btnOK = New System.Windows.Forms.Button
-        Me.dgMemory = New MyDataGrid.a
+        Me.dgMemory = New MyDataGrid.RowSelectGrid
         Me.Panel1.SuspendLayout()
         Me.Panel3.SuspendLayout()
         Me.Panel2.SuspendLayout()
@@ -227,7 +227,7 @@ Partial Class frmBrowse
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents btnCancel As System.Windows.Forms.Button
-    Friend WithEvents dgMemory As MyDataGrid.a
+    Friend WithEvents dgMemory As MyDataGrid.RowSelectGrid
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Panel3 As System.Windows.Forms.Panel

@@ -52,7 +52,7 @@ Partial Public Class frmBrowse
         BoolColumnStyle.Width = 50 'Column Width
         BoolColumnStyle.NullText = "" 'Define NullText
         BoolColumnStyle.Alignment = HorizontalAlignment.Center 'Alignment
-        MyDataGrid.a.NoRowEdited(BoolColumnStyle) ' so that row 0 shows its own flag under Mono
+        MyDataGrid.RowSelectGrid.NoRowEdited(BoolColumnStyle) ' so that row 0 shows its own flag under Mono
 
         MemoryTableStyle.GridColumnStyles.Add(BoolColumnStyle) 'Add Column Style to TableStyle
 

@@ -27,7 +27,7 @@ Partial Class frmSearch
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents btnFind As System.Windows.Forms.Button
     Friend WithEvents btnOK As System.Windows.Forms.Button
-    Friend WithEvents dgMemory As MyDataGrid.a
+    Friend WithEvents dgMemory As MyDataGrid.RowSelectGrid
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents cbDataSearch As System.Windows.Forms.CheckBox
     Friend WithEvents rbNoDraft As System.Windows.Forms.RadioButton
@@ -69,7 +69,7 @@ Partial Class frmSearch
         Me.btnCancel = New System.Windows.Forms.Button()
         Me.btnOK = New System.Windows.Forms.Button()
         Me.btnFind = New System.Windows.Forms.Button()
-        Me.dgMemory = New MyDataGrid.a()
+        Me.dgMemory = New MyDataGrid.RowSelectGrid()
         Me.ContextMenu1 = New System.Windows.Forms.ContextMenu()
         Me.MenuItem1 = New System.Windows.Forms.MenuItem()
         Me.Panel1.SuspendLayout()

@@ -104,7 +104,7 @@ Public Class frmSearch
         tcDraft.Width = 50
         tcDraft.NullText = ""
         tcDraft.Alignment = HorizontalAlignment.Center
-        MyDataGrid.a.NoRowEdited(tcDraft) ' so that row 0 shows its own flag under Mono
+        MyDataGrid.RowSelectGrid.NoRowEdited(tcDraft) ' so that row 0 shows its own flag under Mono
         tsMemory.GridColumnStyles.Add(tcDraft)
 
         Dim tcSubject As New DataGridTextBoxColumn()
