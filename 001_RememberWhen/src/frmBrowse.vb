@@ -203,8 +203,7 @@ Partial Public Class frmBrowse
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        Dim iReturn As Integer 'Define iReturn as an integer
-        iReturn = Process.Start("xdg-open", System.Windows.Forms.Application.StartupPath & "/Browse.html").Id 'Open the html file in the desktop's browser (as frmMain's links)
+        Process.Start("xdg-open", System.Windows.Forms.Application.StartupPath & "/Browse.html") 'Open the html file in the desktop's browser (as frmMain's links)
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click

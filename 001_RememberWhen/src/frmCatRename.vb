@@ -66,8 +66,7 @@ Public Class frmCatRename
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-        Dim rc As Integer
-        rc = Process.Start("xdg-open", Application.StartupPath & "/RememberWhen.html").Id ' the desktop's browser, as frmMain's links
+        Process.Start("xdg-open", Application.StartupPath & "/RememberWhen.html") ' the desktop's browser, as frmMain's links
     End Sub
     ''' <summary>
     ''' Labels and buttons take the theme font colour; the text box is set separately in Load.

@@ -10,7 +10,7 @@ Partial Public Class frmEditDate
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
 
-        Dim intProcessId As Integer = Process.Start("xdg-open", Application.StartupPath & "/RememberWhen.html").Id ' the desktop's browser, as frmMain's links
+        Process.Start("xdg-open", Application.StartupPath & "/RememberWhen.html") ' the desktop's browser, as frmMain's links
 
     End Sub
 

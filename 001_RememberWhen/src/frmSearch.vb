@@ -306,9 +306,8 @@ Public Class frmSearch
     End Sub
 
    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
-      Dim rc As Integer
-      rc = Process.Start("xdg-open", """" & _
-           Application.StartupPath & "/" & "Search.html""").Id ' the desktop's browser, as frmMain's links
+      Process.Start("xdg-open", """" & _
+           Application.StartupPath & "/" & "Search.html""") ' the desktop's browser, as frmMain's links
    End Sub
 
     Private Sub SetLabelColors()
