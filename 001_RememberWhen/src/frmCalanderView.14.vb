@@ -25,7 +25,7 @@ Partial Public Class frmCalanderView
         Me.BackgroundImage = bmpGradient    'set the background to the gradient.
     End Sub
 
-    Private Sub frmEditDate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCalanderView_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetLabelColors()
         Me.BackColor = clrGadient1
         Me.Panel8.BackColor = clrGadient1

@@ -25,7 +25,7 @@ Public Class frmCatRename
     ''' Activated fires each time the form regains focus, such as after the icon picker or message
     ''' box, so the name is reselected each time.
     ''' </summary>
-    Private Sub frmCatAdd_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub frmCatRename_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Me.txtNewCategory.SelectAll()
         ControlSetFocus(Me.txtNewCategory)
     End Sub

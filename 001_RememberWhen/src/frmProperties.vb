@@ -102,7 +102,7 @@ Public Class frmProperties
     ''' SetScreen. A DIC folder must exist in the startup folder, because DirectoryInfo.GetFiles
     ''' throws when the directory is missing.
     ''' </summary>
-    Private Sub frmMemoryOfTheDay_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmProperties_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call SetupHintBoxes()
 
         cmbWordDictionary.BeginUpdate()
@@ -172,7 +172,7 @@ Public Class frmProperties
     ''' <summary>
     ''' Each bitmap is sized to its control at draw time, so docking changes need a redraw.
     ''' </summary>
-    Private Sub frmMemoryOfTheDay_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub frmProperties_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         Call SetLabel6Gradient()
         Call SetPanel1Gradient()
         Call SetPanel2Gradient()

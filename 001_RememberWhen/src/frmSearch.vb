@@ -82,7 +82,7 @@ Public Class frmSearch
         End If
     End Sub
 
-    Private Sub frmBrowse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSearch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim tsMemory As New DataGridTableStyle()
         ' This must match the bound table's name, and each column MappingName must match a column,
@@ -171,7 +171,7 @@ Public Class frmSearch
         End If
     End Sub
 
-    Private Sub frmBrowse_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    Private Sub frmSearch_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         dgMemory.SetBarColors()
         dgMemory.BackColorMask.BackColor = Color.Green
         dgMemory.BackColorMask.ForeColor = Color.Red

@@ -316,11 +316,11 @@ Partial Public Class frmSelectIcon
     End Sub
 
     ''' <summary>
-    ''' Wired to this form's own Load event through Handles MyBase.Load, whatever its name says. It
+    ''' Wired to this form's own Load event through Handles MyBase.Load. It
     ''' runs once per instance, inside ShowDialog, after PopulateImages has already filled the
     ''' boxes.
     ''' </summary>
-    Private Sub frmEditDate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSelectIcon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' The back colour is read from _Public when the form loads, so a change there shows on a
