@@ -17,8 +17,8 @@ Partial Public Class frmCalanderView
 
     Private Sub PaintGradient()
         ' The bitmap is sized to the whole form, but the gradient fills only the client area.
-        Dim bmpGradient As Object = New Bitmap(Me.Width, Me.Height)  'create the bitmap the same size as the form
-        Dim g As Graphics = Graphics.FromImage(CType(bmpGradient, Bitmap)) 'Create a graphics image from the bitmap
+        Dim bmpGradient As New Bitmap(Me.Width, Me.Height)  'create the bitmap the same size as the form
+        Dim g As Graphics = Graphics.FromImage(bmpGradient) 'Create a graphics image from the bitmap
         'draw the gradient
         Dim lgBrush As New Drawing2D.LinearGradientBrush(Me.ClientRectangle, clrGadient1, clrGadient2, Drawing2D.LinearGradientMode.Vertical)
         g.FillRectangle(lgBrush, Me.ClientRectangle)

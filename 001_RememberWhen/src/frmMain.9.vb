@@ -36,7 +36,7 @@ Partial Public Class frmMain
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim Header As String
-        Dim TmpImage As Object = New Bitmap(650, 45)
+        Dim TmpImage As New Bitmap(650, 45)
         Dim TmpG As Graphics
         Dim TmpRect As Rectangle
 
@@ -60,7 +60,7 @@ Partial Public Class frmMain
         e.Graphics.DrawImage(TmpImage, e.MarginBounds.Left, e.MarginBounds.Top - 65, 650, 45)
         TmpLg.Dispose()
         TmpG.Dispose()
-        CType(TmpImage, Bitmap).Dispose()
+        TmpImage.Dispose()
         ' The title uses formAbout's Label6 font, so formAbout must already exist when printing.
         e.Graphics.DrawString("Remember When... ", formAbout.Label6.Font, TmpBrush, e.MarginBounds.Left + 140, e.MarginBounds.Top - 65)
         e.Graphics.DrawString(txtSubject.Text, txtSubject.Font, TmpBrush, e.MarginBounds.Left, e.MarginBounds.Top - 20)
