@@ -1,4 +1,0 @@
-Partial Public Class frmCalanderView
-    Inherits System.Windows.Forms.Form
-
-End Class
