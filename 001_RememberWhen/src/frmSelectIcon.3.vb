@@ -1,4 +1,0 @@
-Partial Public Class frmSelectIcon
-    Inherits System.Windows.Forms.Form
-
-End Class
