@@ -12,8 +12,9 @@ Namespace KMMenuDesignerComponent.KMMenuDesignerComponent
 
     Public Class Globals
 
-        ' frmMain.4 and .5 give the styles as numbers (CType(0, ...), CType(6, ...)); these are taken
-        ' to be the styles that the same menus' items in frmMain.6 name.
+        ' frmMain's InitializeComponent and InitializeComponentPart2 give the styles as numbers
+        ' (CType(0, ...), CType(6, ...)); these are taken to be the styles that the same menus' items
+        ' in InitializeComponentPart3 name.
         Public Enum BackColorStyles
             Office2000 = 0
             DefaultColor = 1
