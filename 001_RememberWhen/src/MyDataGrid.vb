@@ -32,7 +32,6 @@ Module MyDataGrid
 		Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
 		    MyBase.OnCurrentCellChanged(e)
 
-		    Const OFFSET As Integer = 5
 		    Dim rect1 As Rectangle = MyBase.GetCellBounds(MyBase.CurrentCell)
 		    ' A left click is synthesised near the row's left edge so keyboard navigation selects
 		    ' the whole row, as a click does.
