@@ -80,14 +80,13 @@ Partial Public Class frmCalanderView
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
 
         Dim sString As String
-        Dim iReturnID As Int32
 
         ' The help page is expected in the application's startup folder, next to the executable.
         ' xdg-open shows it in the desktop's browser, as links in a memory open.
         sString = Application.StartupPath + "/CalendarView.html"
         ' Process.Start returns at once without waiting, so the dialog stays usable
         ' while the page is open.
-        iReturnID = Process.Start("xdg-open", sString).Id
+        Process.Start("xdg-open", sString)
 
 
     End Sub

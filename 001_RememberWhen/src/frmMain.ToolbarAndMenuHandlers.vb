@@ -330,13 +330,10 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Opens the help page in the desktop's browser through xdg-open, as links in a memory open
-    ''' (Mono cannot hand a file to the shell itself). The call returns at once, and the returned
-    ''' process ID is not used.
+    ''' (Mono cannot hand a file to the shell itself). The call returns at once.
     ''' </summary>
     Private Sub mnuContents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuContents.Click
-        Dim x As Integer
-
-        x = Process.Start("xdg-open", Application.StartupPath & "/RememberWhen.html").Id
+        Process.Start("xdg-open", Application.StartupPath & "/RememberWhen.html")
     End Sub
 
     Private Sub mnuRandomMemory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRandomMemory.Click

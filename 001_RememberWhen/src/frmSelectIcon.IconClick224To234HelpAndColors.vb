@@ -111,7 +111,7 @@ Partial Public Class frmSelectIcon
     Private Sub MenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         ' Opens RememberWhen.html from the application folder in the desktop's browser through
         ' xdg-open, as links in a memory open (Mono cannot hand a file to the shell itself).
-        Dim ReturnValue = Process.Start("xdg-open", Application.StartupPath & "/RememberWhen.html")
+        Process.Start("xdg-open", Application.StartupPath & "/RememberWhen.html")
     End Sub
 
     Private Sub SetPanel1000Gradient()
