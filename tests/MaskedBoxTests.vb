@@ -33,6 +33,15 @@ Public Class MaskedBoxTests
             box.SelectAll()
             Assert.True(box.Press(Keys.Control Or Keys.C))
             Assert.Equal("5551234567", Clipboard.GetText())
+            ' A key the box leaves alone reaches the form's menu shortcut.
+            Dim saved = 0
+            Using form As New Form With {.Menu = New MainMenu}
+                Dim item = form.Menu.MenuItems.Add("Save", Sub() saved += 1)
+                item.Shortcut = Shortcut.CtrlS
+                form.Controls.Add(box)
+                Assert.True(box.Press(Keys.Control Or Keys.S))
+            End Using
+            Assert.Equal(1, saved)
         End Using
     End Sub
 

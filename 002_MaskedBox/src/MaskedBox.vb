@@ -127,7 +127,8 @@ Public Class MaskedBox
             End If
             handled = True
         End If
-        Return handled
+        ' Other keys go on to the base class, which passes them to the form's menu shortcuts.
+        Return handled OrElse MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Protected Overrides Sub OnKeyPress(ByVal e As System.Windows.Forms.KeyPressEventArgs)
 
