@@ -72,7 +72,15 @@ Public Class CalendarTests
         AddMemory(#2/29/2024#, "Leap day")
         OpenCalendar(main, Sub(f As Form)
                                Dim cal = CType(f, frmCalanderView)
-                               cal.nudYear.Value = 2024
+                               ' A day-first locale still lays each month out from its own first weekday.
+                               Dim before = Threading.Thread.CurrentThread.CurrentCulture
+                               Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                               Try
+                                   cal.nudYear.Value = 2024
+                               Finally
+                                   Threading.Thread.CurrentThread.CurrentCulture = before
+                               End Try
+                               Assert.Equal(CInt(#2/1/2024#.DayOfWeek) + 1, CInt(CStr(Day(cal, 2, 1).Tag).Substring(1)))
                                Assert.Equal(clrPopulation1, Day(cal, 2, 29).BackColor)
                                cal.nudYear.Value = 2023
                                Assert.Equal(28, Days(cal, 2).Count(Function(l) l.Text <> ""))
