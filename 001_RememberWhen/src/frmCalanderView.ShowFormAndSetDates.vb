@@ -98,9 +98,9 @@ Partial Public Class frmCalanderView
         Dim ThisDateString As String
         Dim DaysInMonth As Integer
         Dim StartingDOW As Integer
-        ' The text is month/day/year, so it is parsed with the invariant culture, as DateCountColor
-        ' writes its keys; the current culture might read "2/1/2024" as 2 January.
-        ThisDate = Date.Parse("1/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ' Each month's first day is built from numbers, as DaysInMonth is, so no culture can read
+        ' the month as the day.
+        ThisDate = New Date(Me.nudYear.Value, 1, 1)
         ' nudYear.Value must stay within 1 to 9999, or DaysInMonth throws.
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 1)
         StartingDOW = ThisDate.DayOfWeek
@@ -140,7 +140,7 @@ Partial Public Class frmCalanderView
         ' Update repaints the month at once, so each grid appears as it is filled rather than all
         ' at the end.
         Me.grpJanuary.Update()
-        ThisDate = Date.Parse("2/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 2, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 2)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpFebruary.Controls
@@ -163,7 +163,7 @@ Partial Public Class frmCalanderView
             End If
         Next
         Me.grpFebruary.Update()
-        ThisDate = Date.Parse("3/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 3, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 3)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpMarch.Controls
@@ -186,7 +186,7 @@ Partial Public Class frmCalanderView
             End If
         Next
         Me.grpMarch.Update()
-        ThisDate = Date.Parse("4/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 4, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 4)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpApril.Controls
@@ -209,7 +209,7 @@ Partial Public Class frmCalanderView
             End If
         Next
         Me.grpApril.Update()
-        ThisDate = Date.Parse("5/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 5, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 5)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpMay.Controls
@@ -232,7 +232,7 @@ Partial Public Class frmCalanderView
             End If
         Next
         Me.grpMay.Update()
-        ThisDate = Date.Parse("6/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 6, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 6)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpJune.Controls
@@ -255,7 +255,7 @@ Partial Public Class frmCalanderView
             End If
         Next
         Me.grpJune.Update()
-        ThisDate = Date.Parse("7/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 7, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 7)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpJuly.Controls
@@ -278,7 +278,7 @@ Partial Public Class frmCalanderView
             End If
         Next
         Me.grpJuly.Update()
-        ThisDate = Date.Parse("8/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 8, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 8)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpAugust.Controls
@@ -301,7 +301,7 @@ Partial Public Class frmCalanderView
             End If
         Next
         Me.grpAugust.Update()
-        ThisDate = Date.Parse("9/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 9, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 9)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpSeptember.Controls
@@ -324,7 +324,7 @@ Partial Public Class frmCalanderView
             End If
         Next
         Me.grpSeptember.Update()
-        ThisDate = Date.Parse("10/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 10, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 10)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpOctober.Controls
@@ -347,7 +347,7 @@ Partial Public Class frmCalanderView
             End If
         Next
         Me.grpOctober.Update()
-        ThisDate = Date.Parse("11/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 11, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 11)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpNovember.Controls
@@ -370,7 +370,7 @@ Partial Public Class frmCalanderView
             End If
         Next
         Me.grpNovember.Update()
-        ThisDate = Date.Parse("12/1/" & Me.nudYear.Value.ToString, Globalization.CultureInfo.InvariantCulture)
+        ThisDate = New Date(Me.nudYear.Value, 12, 1)
         DaysInMonth = DateTime.DaysInMonth(Me.nudYear.Value, 12)
         StartingDOW = ThisDate.DayOfWeek
         For Each Control In Me.grpDecember.Controls
